@@ -588,21 +588,21 @@ Public Class GeniusMain
 
     Private Sub VLRAToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles VLRAToolStripMenuItem.Click
         ClearSpinMinMaxValuesChildren()
-        CG.SetDefaultsandRanges(WelvoTix.CommsGenius.BatteryTypeEnum.VRLA)
+        CG.SetDefaultsandRanges(WelvoTix.CommsGenius.BatteryTypeEnum.VLRA)
         RefreshMinMax()
         RefreshSpins()
     End Sub
 
     Private Sub FloodedLeadAcidToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FloodedLeadAcidToolStripMenuItem.Click
         ClearSpinMinMaxValuesChildren()
-        CG.SetDefaultsandRanges(WelvoTix.CommsGenius.BatteryTypeEnum.FloodedLead)
+        CG.SetDefaultsandRanges(WelvoTix.CommsGenius.BatteryTypeEnum.FLOOD)
         RefreshMinMax()
         RefreshSpins()
     End Sub
 
     Private Sub GenericToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
         ClearSpinMinMaxValuesChildren()
-        CG.SetDefaultsandRanges(WelvoTix.CommsGenius.BatteryTypeEnum.Generic)
+        CG.SetDefaultsandRanges(WelvoTix.CommsGenius.BatteryTypeEnum.UNSPECIFIED)
         RefreshMinMax()
         RefreshSpins()
 
@@ -630,9 +630,9 @@ Public Class GeniusMain
             Select Case CG.SystemRecord.ST24BattChemistry
                 Case WelvoTix.CommsGenius.BatteryTypeEnum.NiCad
                     NiCadToolStripMenuItem.Enabled = True
-                Case WelvoTix.CommsGenius.BatteryTypeEnum.VRLA
+                Case WelvoTix.CommsGenius.BatteryTypeEnum.VLRA
                     VLRAToolStripMenuItem.Enabled = True
-                Case WelvoTix.CommsGenius.BatteryTypeEnum.FloodedLead
+                Case WelvoTix.CommsGenius.BatteryTypeEnum.FLOOD
                     FloodedLeadAcidToolStripMenuItem.Enabled = True
             End Select
         End If

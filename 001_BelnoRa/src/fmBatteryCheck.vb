@@ -97,7 +97,7 @@ Public Class fmBatteryCheck
             With Me.Controls.Find(ass, False)(0)
                 ' The partner shows a share of charger 1's rated current. For example, a rating of
                 ' 40 at 25 percent gives 10.
-                .Text = CDouble(CurRating1.Text) * spin.Value / 100
+                .Text = CDbl(CurRating1.Text) * spin.Value / 100
             End With
             SpinLock = False
         End If

@@ -31,7 +31,7 @@ Public Class fmChargerConfiguration
 
     Public Overrides Sub btnRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         CG.SystemSettings(False)
-        CG.ReadChargerInfoStrings(WelvoTix.board.Charger1)
+        CG.ReadChargerInfoStrings(WelvoTix.CommsGenius.ChargerIDEnum.Charger1)
     End Sub
 
     Public Overrides Sub btnWrite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

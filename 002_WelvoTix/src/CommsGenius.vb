@@ -63,6 +63,33 @@ Public Class CommsGenius
     Public FLOOD_GUID As Guid
     Public DEFAULT_GUID As Guid
 
+    ''' <summary>
+    ''' Off-line (file) mode: the connection never opens, so a charger command ends as
+    ''' Error_Opening_Connect_Port and raises CommError.
+    ''' </summary>
+    Public Sub New()
+        Me.New(New ProtocolTemplate)
+    End Sub
+
+    Public Sub New(ByVal ComPortName As String)
+        Me.New(New USB_Cable(ComPortName))
+    End Sub
+
+    Private Sub New(ByVal Connection As ProtocolTemplate)
+        GENIUS_DATA = New dsGenius
+        MinMaxTable = New dsMinMax
+        DefaultsTable = New dsGenius
+        ' These fixed GUIDs key the default and range rows of each chemistry in the resources.
+        NICAD_GUID = New Guid("6f0d7a21-3c51-4e0b-9a1e-0c4d2b9e0a01")
+        VLRA_GUID = New Guid("6f0d7a21-3c51-4e0b-9a1e-0c4d2b9e0a02")
+        FLOOD_GUID = New Guid("6f0d7a21-3c51-4e0b-9a1e-0c4d2b9e0a03")
+        DEFAULT_GUID = New Guid("6f0d7a21-3c51-4e0b-9a1e-0c4d2b9e0a04")
+        TEST_GUID = New Guid("6f0d7a21-3c51-4e0b-9a1e-0c4d2b9e0aff")
+        CommsGeniusFirmwareExtension = "hex"
+        ProtocolConnection = Connection
+        InitDataTables()
+    End Sub
+
     Public Function GetStateIDText(ByVal StateNum As StateIDenum) As String
         Return [Enum].GetName(GetType(StateIDenum), StateNum).Replace("_", " ")
     End Function

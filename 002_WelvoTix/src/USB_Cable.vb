@@ -69,6 +69,17 @@ Public Class USB_Cable
         End If
 
     End Sub
+    ''' <summary>
+    ''' SendCommand polls this while it waits, so replies are collected where the port never
+    ''' raises DataReceived.
+    ''' </summary>
+    Public Overrides Function CheckDataReceived() As Boolean
+        If RS232_Port.IsOpen AndAlso RS232_Port.BytesToRead > 0 Then
+            RS232_Port_DataReceived(RS232_Port, Nothing)
+            Return True
+        End If
+    End Function
+
     Public Overrides Sub SendData(ByVal DataString As String)
         RS232_Port.Write(DataString)
 

@@ -17,9 +17,11 @@ Public Module mdGlobals
 
     Private i As Integer
     ''' <summary>
-    ''' Win32 Sleep blocks the calling thread for the given number of milliseconds.
+    ''' Blocks the calling thread for the given number of milliseconds.
     ''' </summary>
-    Public Declare Sub Sleep Lib "KERNEL32" Alias "Sleep" (ByVal dwMilliseconds As Integer)
+    Public Sub Sleep(ByVal dwMilliseconds As Integer)
+        Threading.Thread.Sleep(dwMilliseconds)
+    End Sub
 
     Private CRCinProgress As Boolean = False
 

@@ -1,0 +1,2 @@
+Public Class ProtocolHelpDia
+End Class
