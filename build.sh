@@ -2,7 +2,7 @@
 # Builds everything, then runs the tests under Mono.
 set -euo pipefail
 cd "$(dirname "$0")"
-dotnet build tests/WelvoTix.Tests/WelvoTix.Tests.vbproj -nologo -v q
+dotnet build BelnoRa.sln -nologo -v q
 runner=~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe
 log=$(mktemp)
 status=0
