@@ -1608,7 +1608,7 @@ Public Class CommsGenius
             ByteCount = ConvertByteToHex(1)
 
             Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & DeviceHex, Success)
-            If Reply = "01" Then Return True
+            Return Reply = "01"
 
         Else
             FunctionCode = ConvertByteToHex(&HF)

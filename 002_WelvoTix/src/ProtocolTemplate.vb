@@ -438,8 +438,8 @@ Public Class ProtocolTemplate
 
     ''' <summary>
     ''' SendCommand blocks the caller. Each try waits up to TimeOutMS in 10 ms polls, so the
-    ''' defaults of 3 tries × 1000 ms can hold it for about 3 s. Retries resend without calling
-    ''' Reset, so the receive buffer and state from the previous try carry over.
+    ''' defaults of 3 tries × 1000 ms can hold it for about 3 s. Each retry resets the receive
+    ''' buffer and state first, so it waits for its own reply.
     ''' </summary>
     Public Overridable Sub SendCommand()
         Abort = False
@@ -459,6 +459,7 @@ Public Class ProtocolTemplate
 
                 If Try1 > 1 Then
                     SetCommStatus(CommStatusEnum.Retry_Command)
+                    Reset()
                 End If
 
                 Try1 = Try1 + 1

@@ -78,6 +78,7 @@ Public Class USB_Cable
             RS232_Port_DataReceived(RS232_Port, Nothing)
             Return True
         End If
+        Return False
     End Function
 
     Public Overrides Sub SendData(ByVal DataString As String)

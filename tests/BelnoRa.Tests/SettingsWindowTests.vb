@@ -1,0 +1,71 @@
+''' <summary>
+''' The program's own windows over an off-line CommsGenius, joined as GeniusMain joins them.
+''' </summary>
+Public Class SettingsWindowTests
+    Implements IDisposable
+
+    Private Equalize As fmSystemEqualize
+
+    Public Sub New()
+        CG = New CommsGenius()
+        dvSystemData = CG.dvSystemData
+        dvCharger1 = CG.dvCharger1
+        dvCharger2 = CG.dvCharger2
+        ' As GeniusMain.LoadFormMenuItem_Click opens a View window; here it has no MDI parent.
+        Equalize = New fmSystemEqualize
+        Equalize.FormID = FormEnum.fmSystemEqualize
+        Equalize.Show()
+        MAIN_FORM = New GeniusMain
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Equalize.Dispose()
+        MAIN_FORM.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ViewWindow_ShowsTheRecordScaledAndWritesAChangeBack()
+        Assert.Equal(CG.SystemRecord.ST02EqualizeSetpointPerCell / 10000D, Equalize.EqualizeSetpoint2PerCell.Value)
+        Assert.Equal(CDec(CG.MinMax.vEqualizeSetmax), Equalize.EqualizeSetpoint2PerCell.Maximum)
+
+        Equalize.EqualizeSetpoint2PerCell.Value = CG.MinMax.vEqualizeSetmax
+        Assert.Equal(CInt(CG.MinMax.vEqualizeSetmax * 10000), CInt(CG.SystemRecord.ST02EqualizeSetpointPerCell))
+    End Sub
+
+    <Fact>
+    Public Sub RefreshSpin_TurnsAPerCellValueThatBreaksAnInterlockRed()
+        Dim Spin = Equalize.EqualizeSetpoint2PerCell
+        Dim Float As UShort = CG.SystemRecord.ST01FloatSetpointPerCell
+        CG.SystemRecord.ST01FloatSetpointPerCell = CG.SystemRecord.ST02EqualizeSetpointPerCell + 100
+        Equalize.RefreshSpins()
+        Assert.Equal(Drawing.Color.Red, Spin.BackColor)
+
+        CG.SystemRecord.ST01FloatSetpointPerCell = Float
+        Equalize.RefreshSpins()
+        Assert.NotEqual(Drawing.Color.Red, Spin.BackColor)
+    End Sub
+
+    <Fact>
+    Public Sub RevertToAChemistry_ChangesTheRecordAndTheRanges()
+        MAIN_FORM.FloodedLeadAcidToolStripMenuItem.PerformClick()
+
+        Assert.Equal(CommsGenius.BatteryTypeEnum.FLOOD, CType(CG.SystemRecord.ST24BattChemistry, CommsGenius.BatteryTypeEnum))
+        Assert.Equal(CG.FLOOD_GUID, CG.MinMax.SystemID)
+        Assert.Equal(CG.DefaultsTable.SystemData.FindBySystemIDDeviceIDStateID(CG.FLOOD_GUID, 0, 0).ST02EqualizeSetpointPerCell,
+                     CG.SystemRecord.ST02EqualizeSetpointPerCell)
+    End Sub
+
+    <Fact>
+    Public Sub LoadCalFile_OfASavedFile_RestoresTheRecord()
+        Dim FileName As String = Path.GetTempFileName()
+        Dim SavedCells As Short = CG.SystemRecord.ST23CellCount
+        Global.BelnoRa.My.MySettings.Default.DefaultSaveFile = FileName
+        Assert.True(SaveCalData())
+
+        CG.SystemRecord.ST23CellCount = SavedCells + 1
+        LoadCalFile(FileName)
+        File.Delete(FileName)
+
+        Assert.Equal(SavedCells, CG.SystemRecord.ST23CellCount)
+    End Sub
+End Class
