@@ -13,10 +13,10 @@ while [ ! -e "$CHARGER_PORT" ]; do sleep 0.2; done
 runner=~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe
 log=$(mktemp)
 status=0
-xvfb-run -a mono "$runner" tests/WelvoTix.Tests/bin/Debug/net48/WelvoTix.Tests.dll -nologo -noappdomain > "$log" 2>&1 || status=$?
+xvfb-run -a mono "$runner" tests/*/bin/Debug/net48/*.Tests.dll -nologo -noappdomain > "$log" 2>&1 || status=$?
 grep -v '^Log Entry\|^  :\|^   *at ' "$log" || true
 # The plain closing line: N passed, N failed.
-awk '/Total: [0-9]+, Errors/ { gsub(",", ""); t += $3; e += $5; f += $7; s += $9 }
+awk '/Total: +[0-9]+, Errors/ { gsub(",", ""); t += $3; e += $5; f += $7; s += $9 }
      END { print t - e - f - s " passed, " e + f " failed, " s " skipped" }' "$log"
 rm -f "$log"
 exit $status

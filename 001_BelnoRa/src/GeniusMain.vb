@@ -324,7 +324,9 @@ Public Class GeniusMain
                     FormTemplate.FormID = sender.tag
                     FormTemplate.Tag = sender.tag
                     FormCollection.Add(FormTemplate, sender.Tag.ToString)
-
+                    ' Parented before Show: Mono cannot turn an already shown tool window into an
+                    ' MDI child from its Load.
+                    FormTemplate.MdiParent = Me
                     FormTemplate.Show()
                     ' A window opened while operating mode is active starts disabled, which
                     ' matches what DisableChildForms does to the windows already open.
@@ -489,10 +491,13 @@ Public Class GeniusMain
 
             If TypeOf ChildForm Is SettingsTemplate Then
                 SettingsForm = CType(ChildForm, SettingsTemplate)
-                ' Bindings on each settings window's SystemData manager are resumed here and
-                ' suspended in BindingsEnd. Every caller pairs the two around a data change.
-                Dim myCurrencyManager As CurrencyManager = CType(SettingsForm.BindingContext.Item(CG.GENIUS_DATA.SystemData), CurrencyManager)
+                ' Bindings on each settings window's dvSystemData manager (the view its controls
+                ' are bound to) are resumed here and suspended in BindingsEnd. Every caller pairs
+                ' the two around a data change. Mono's ResumeBinding does not push the data, so
+                ' Refresh does.
+                Dim myCurrencyManager As CurrencyManager = CType(SettingsForm.BindingContext.Item(dvSystemData), CurrencyManager)
                 myCurrencyManager.ResumeBinding()
+                myCurrencyManager.Refresh()
             End If
         Next
     End Sub
@@ -504,7 +509,7 @@ Public Class GeniusMain
 
             If TypeOf ChildForm Is SettingsTemplate Then
                 SettingsForm = CType(ChildForm, SettingsTemplate)
-                Dim myCurrencyManager As CurrencyManager = CType(SettingsForm.BindingContext.Item(CG.GENIUS_DATA.SystemData), CurrencyManager)
+                Dim myCurrencyManager As CurrencyManager = CType(SettingsForm.BindingContext.Item(dvSystemData), CurrencyManager)
                 myCurrencyManager.SuspendBinding()
             End If
         Next
@@ -578,24 +583,32 @@ Public Class GeniusMain
     End Sub
 
     Private Sub NiCadToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles NiCadToolStripMenuItem.Click
-        ' The order is: clear limits, apply the battery type's defaults and ranges, reapply
-        ' limits, then revalidate the spins. The other battery types below follow the same order.
+        ' The order is: clear limits, apply the battery type's defaults and ranges with bindings
+        ' suspended (as Open does, so no bound control writes back into the row being filled),
+        ' reapply limits, then revalidate the spins. The other battery types below follow the same
+        ' order.
         ClearSpinMinMaxValuesChildren()
+        BindingsEnd()
         CG.SetDefaultsandRanges(WelvoTix.CommsGenius.BatteryTypeEnum.NiCad)
+        BindingsStart()
         RefreshMinMax()
         RefreshSpins()
     End Sub
 
     Private Sub VLRAToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles VLRAToolStripMenuItem.Click
         ClearSpinMinMaxValuesChildren()
+        BindingsEnd()
         CG.SetDefaultsandRanges(WelvoTix.CommsGenius.BatteryTypeEnum.VLRA)
+        BindingsStart()
         RefreshMinMax()
         RefreshSpins()
     End Sub
 
     Private Sub FloodedLeadAcidToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FloodedLeadAcidToolStripMenuItem.Click
         ClearSpinMinMaxValuesChildren()
+        BindingsEnd()
         CG.SetDefaultsandRanges(WelvoTix.CommsGenius.BatteryTypeEnum.FLOOD)
+        BindingsStart()
         RefreshMinMax()
         RefreshSpins()
     End Sub

@@ -120,8 +120,9 @@ Public Class SettingsTemplate
         SpinLock = True
         Try
             Dim PerCell As NumericUpDown = DirectCast(sender, NumericUpDown)
-            ' Commit the spin's pending edit into SystemData before the range is rechecked.
-            DirectCast(Me.BindingContext(CG.GENIUS_DATA.SystemData), CurrencyManager).EndCurrentEdit()
+            ' Write the spin's new value into SystemData before the range is rechecked, so the
+            ' validation below cannot push the old value back into the spin.
+            PerCell.DataBindings("Value").WriteValue()
             RefreshSpin(PerCell)
             Me.ValidateChildren()
             ' Commit again, since validation may have changed bound values.

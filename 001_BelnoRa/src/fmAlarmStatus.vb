@@ -6,6 +6,7 @@ Public Class fmAlarmStatus
     End Sub
     Private Sub Form_Load (ByVal sender As Object, ByVal e As System.EventArgs)  Handles MyBase.Load
         tbCellCount = Me.CellCount
+        RefreshSpins() ' the base Load ran it before tbCellCount was set, leaving the totals at 0
         Me.Location = My.Settings.fmAlarmStatusLocation
         Call UpdateDualChargers()
     End Sub
@@ -127,7 +128,7 @@ Public Class fmAlarmStatus
     ''' to the list as rebuilt in BindControls, not the designer items.
     ''' </summary>
     Public Sub Format100Enable(sender As Object, e As System.Windows.Forms.ConvertEventArgs)
-        e.Value = ((e.Value - 200) / 100)
+        e.Value = Convert.ChangeType((e.Value - 200) / 100, e.DesiredType)
     End Sub
 
     Public Overrides Sub btnRead_Click(sender As Object, e As System.EventArgs)

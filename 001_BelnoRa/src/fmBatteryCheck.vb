@@ -8,6 +8,7 @@ Public Class fmBatteryCheck
     Private Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs) _
            Handles MyBase.Load
         tbCellCount = CellCount
+        RefreshSpins() ' the base Load ran it before tbCellCount was set, leaving the totals at 0
         Me.Location = My.Settings.fmBatteryRedundancyCheckLocation
 
     End Sub

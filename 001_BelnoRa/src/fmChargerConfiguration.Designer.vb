@@ -47,6 +47,7 @@ Partial Class fmChargerConfiguration
         Me.ChargerCellChem.BackColor = System.Drawing.SystemColors.Control
         Me.ChargerCellChem.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawFixed
         Me.ChargerCellChem.Enabled = False
+        Me.ChargerCellChem.ItemHeight = 13
         Me.ChargerCellChem.Items.AddRange(New Object() {"NiCd", "VRLA", "Flooded Lead Acid"})
         Me.ChargerCellChem.Location = New System.Drawing.Point(147, 144)
         Me.ChargerCellChem.Name = "ChargerCellChem"

@@ -9,6 +9,7 @@ Public Class fmSystemOutput
     Private Sub Form_Load(sender As Object, e As System.EventArgs) Handles Me.Load
         'position form
         tbCellCount = CellCount 'set the tbCellCount to the control on the form since it is used by the formatting routines when inputs are parsed
+        RefreshSpins() ' the base Load ran it before tbCellCount was set, leaving the totals at 0
         Me.Location = My.Settings.fmSystemOutputLocation
         'update the dualcharger status
         UpdateDualChargers()

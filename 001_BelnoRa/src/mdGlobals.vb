@@ -247,14 +247,15 @@ Module mdGlobals
     ''' <summary>
     ''' Binding converters: Format runs from data to control, Parse from control to data, and each
     ''' pair must stay exact inverses or values drift on a round trip. Format1K shows a stored 1500
-    ''' as 1.5; Parse1k stores 1.5 as 1500.
+    ''' as 1.5; Parse1k stores 1.5 as 1500. A Format result must be of DesiredType: Mono's binding
+    ''' otherwise shows the stored value unscaled.
     ''' </summary>
     Public Sub Parse1k(sender As Object, e As ConvertEventArgs)
         e.Value = e.Value * 1000
 
     End Sub
     Public Sub Format1K(sender As Object, e As ConvertEventArgs)
-        e.Value = e.Value / 1000
+        e.Value = Convert.ChangeType(e.Value / 1000, e.DesiredType)
 
     End Sub
     Public Sub Parse10k(sender As Object, e As ConvertEventArgs)
@@ -262,7 +263,7 @@ Module mdGlobals
 
     End Sub
     Public Sub Format10K(sender As Object, e As ConvertEventArgs)
-        e.Value = e.Value / 10000
+        e.Value = Convert.ChangeType(e.Value / 10000, e.DesiredType)
 
     End Sub
     Public Sub ParseN100(sender As Object, e As ConvertEventArgs)
@@ -270,7 +271,7 @@ Module mdGlobals
 
     End Sub
     Public Sub FormatN100(sender As Object, e As ConvertEventArgs)
-        e.Value = e.Value / (-100)
+        e.Value = Convert.ChangeType(e.Value / (-100), e.DesiredType)
 
     End Sub
     Public Sub Parse100(sender As Object, e As ConvertEventArgs)
@@ -278,7 +279,7 @@ Module mdGlobals
 
     End Sub
     Public Sub Format100(sender As Object, e As ConvertEventArgs)
-        e.Value = e.Value / 100
+        e.Value = Convert.ChangeType(e.Value / 100, e.DesiredType)
 
 
     End Sub
@@ -287,7 +288,7 @@ Module mdGlobals
 
     End Sub
     Public Sub Format10(sender As Object, e As ConvertEventArgs)
-        e.Value = e.Value / 10
+        e.Value = Convert.ChangeType(e.Value / 10, e.DesiredType)
 
     End Sub
     ''' <summary>
@@ -298,7 +299,7 @@ Module mdGlobals
 
     End Sub
     Public Sub Format10L(sender As Object, e As ConvertEventArgs)
-        e.Value = e.Value * 10
+        e.Value = Convert.ChangeType(e.Value * 10, e.DesiredType)
 
     End Sub
     ''' <summary>

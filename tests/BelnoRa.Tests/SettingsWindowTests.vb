@@ -11,7 +11,9 @@ Public Class SettingsWindowTests
         dvSystemData = CG.dvSystemData
         dvCharger1 = CG.dvCharger1
         dvCharger2 = CG.dvCharger2
-        ' As GeniusMain.LoadFormMenuItem_Click opens a View window; here it has no MDI parent.
+        ' As GeniusMain.LoadFormMenuItem_Click opens a View window, but on its own: the main
+        ' window is not shown, so that its Load (the getting-started dialog) does not run.
+        MAIN_FORM = Nothing
         Equalize = New fmSystemEqualize
         Equalize.FormID = FormEnum.fmSystemEqualize
         Equalize.Show()
