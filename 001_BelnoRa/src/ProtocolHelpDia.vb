@@ -1,2 +1,0 @@
-Public Class ProtocolHelpDia
-End Class
