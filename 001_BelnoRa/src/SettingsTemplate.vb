@@ -7,6 +7,9 @@ Public Class SettingsTemplate
 
     Public Sub New()
         InitializeComponent()
+        ' A window of its own binding context, as .NET gives each form: Mono hands an MDI child its
+        ' parent's, where a closed window's bindings stay and throw when the view is refreshed.
+        Me.BindingContext = New BindingContext
         Me.Hide()
         ' This default back color restores fields after they were marked red.
         SysemColor = TempTb.BackColor

@@ -79,7 +79,9 @@ Public Class fmOperatingMode
 
         'Bind equalize timer and format as H:M
         Dim FormatTimeBinding As Binding
-        FormatTimeBinding = New Binding("Text", dvSystemData, "SV2EqualizeTimer")
+        ' Shown only: the H:M text does not parse back into the timer, and the failed parse would
+        ' cancel validation, which under Mono keeps the window from closing.
+        FormatTimeBinding = New Binding("Text", dvSystemData, "SV2EqualizeTimer", False, DataSourceUpdateMode.Never)
         AddHandler FormatTimeBinding.Format, AddressOf FormatTime
         txtEqlTimeRemain.DataBindings.Add(FormatTimeBinding)
 
