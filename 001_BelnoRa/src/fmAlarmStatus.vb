@@ -6,7 +6,8 @@ Public Class fmAlarmStatus
     End Sub
     Private Sub Form_Load (ByVal sender As Object, ByVal e As System.EventArgs)  Handles MyBase.Load
         tbCellCount = Me.CellCount
-        RefreshSpins() ' the base Load ran it before tbCellCount was set, leaving the totals at 0
+        ' The base Load ran this before tbCellCount was set, which left the totals at 0.
+        RefreshSpins()
         Me.Location = My.Settings.fmAlarmStatusLocation
         Call UpdateDualChargers()
     End Sub

@@ -8,7 +8,8 @@ Public Class fmBatteryCheck
     Private Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs) _
            Handles MyBase.Load
         tbCellCount = CellCount
-        RefreshSpins() ' the base Load ran it before tbCellCount was set, leaving the totals at 0
+        ' The base Load ran this before tbCellCount was set, which left the totals at 0.
+        RefreshSpins()
         Me.Location = My.Settings.fmBatteryRedundancyCheckLocation
 
     End Sub

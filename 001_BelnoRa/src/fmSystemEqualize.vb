@@ -1,7 +1,8 @@
 Public Class fmSystemEqualize
     Private Sub Form_Load(sender As Object, e As EventArgs) Handles Me.Load
         tbCellCount = Me.CellCount
-        RefreshSpins() ' the base Load ran it before tbCellCount was set, leaving the totals at 0
+        ' The base Load ran this before tbCellCount was set, which left the totals at 0.
+        RefreshSpins()
         Me.Location = My.Settings.fmSystemEqualizeLocation
         ' Run the handler once by hand so the interval box's enabled state matches the checkbox as
         ' loaded, since no CheckedChanged may fire at startup.

@@ -9,7 +9,8 @@ Public Class fmSystemOutput
     Private Sub Form_Load(sender As Object, e As System.EventArgs) Handles Me.Load
         'position form
         tbCellCount = CellCount 'set the tbCellCount to the control on the form since it is used by the formatting routines when inputs are parsed
-        RefreshSpins() ' the base Load ran it before tbCellCount was set, leaving the totals at 0
+        ' The base Load ran this before tbCellCount was set, which left the totals at 0.
+        RefreshSpins()
         Me.Location = My.Settings.fmSystemOutputLocation
         'update the dualcharger status
         UpdateDualChargers()
