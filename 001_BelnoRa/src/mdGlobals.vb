@@ -440,12 +440,9 @@ Module mdGlobals
         End If
 
         If Save Then
-            ' The document stays in sync with the dataset it wraps, so later edits to that dataset
-            ' are written by the next save.
-            If SAVE_DATA_DOCUMENT Is Nothing Then
-                SAVE_DATA_DOCUMENT = New System.Xml.XmlDataDocument(CG.GENIUS_DATA_SETTINGS_FILE)
-
-            End If
+            ' GENIUS_DATA_SETTINGS_FILE returns a copy, so the document is built anew at each save
+            ' to write the settings as they are now.
+            SAVE_DATA_DOCUMENT = New System.Xml.XmlDataDocument(CG.GENIUS_DATA_SETTINGS_FILE)
 
             If File.Exists(Filepath) Then
                 File.Delete(Filepath)

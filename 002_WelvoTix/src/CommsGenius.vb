@@ -841,15 +841,14 @@ Public Class CommsGenius
         DeviceHex = "Pinging ModBus Port"
         ModBusName = ""
 
-        ' The same identification request for object 0. Ping also drops the last two characters of
-        ' the reply before decoding.
+        ' The same identification request for object 0.
         FunctionCode = ConvertByteToHex(&H2B)
         AddressHex = ConvertUIntToHex(1)
         Data = ConvertByteToHex(14) & ConvertByteToHex(4) & ConvertByteToHex(0)
 
         Reply = SendModbusCommand(FunctionCode, Data, "Reading " & DeviceHex, Success)
         If Not Reply = "" Then
-            ModBusName = UnencodeToString(Reply.Substring(14, Reply.Length - 16))
+            ModBusName = UnencodeToString(Reply.Substring(14, Reply.Length - 14))
         Else
             ModBusName = ""
         End If

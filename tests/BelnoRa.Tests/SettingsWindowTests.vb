@@ -63,11 +63,14 @@ Public Class SettingsWindowTests
         Dim SavedCells As Short = CG.SystemRecord.ST23CellCount
         Global.BelnoRa.My.MySettings.Default.DefaultSaveFile = FileName
         Assert.True(SaveCalData())
-
+        ' A second save of the same file writes the settings as they are then.
         CG.SystemRecord.ST23CellCount = SavedCells + 1
+        Assert.True(SaveCalData())
+
+        CG.SystemRecord.ST23CellCount = SavedCells + 2
         LoadCalFile(FileName)
         File.Delete(FileName)
 
-        Assert.Equal(SavedCells, CG.SystemRecord.ST23CellCount)
+        Assert.Equal(CShort(SavedCells + 1), CG.SystemRecord.ST23CellCount)
     End Sub
 End Class

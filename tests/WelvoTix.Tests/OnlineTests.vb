@@ -13,7 +13,7 @@ Public Class OnlineTests
     <Fact>
     Public Sub Ping_FindsTheDevice()
         Dim CG = Connect()
-        Assert.NotEqual("", CG.ModBusName)
+        Assert.Equal("Stand-in Power", CG.ModBusName)
         CG.CloseConnectPort()
     End Sub
 
