@@ -499,8 +499,7 @@ Module mdGlobals
 
         CG.GENIUS_DATA_SETTINGS_FILE = Data
 
-        ' Cleared so the next SaveCalData builds a new document over the dataset just handed to
-        ' CG.
+        ' Cleared: SaveCalData builds its own document over CG's settings at each save.
         SAVE_DATA_DOCUMENT = Nothing
         Data = Nothing
 
