@@ -228,6 +228,9 @@ Public Class CommsGenius
         Charger1Record = GENIUS_DATA.Chargers.NewRow
         Charger1Record.SystemID = SystemGUID
         Charger1Record.ChargerID = 1
+        ' A charger row takes the device and state of its system row, which complete its key.
+        Charger1Record.DeviceID = SystemRecord.DeviceID
+        Charger1Record.StateID = SystemRecord.StateID
         GENIUS_DATA.Chargers.Rows.Add(Charger1Record)
     End Sub
 
@@ -235,6 +238,8 @@ Public Class CommsGenius
         Charger2Record = GENIUS_DATA.Chargers.NewRow
         Charger2Record.SystemID = SystemGUID
         Charger2Record.ChargerID = 2
+        Charger2Record.DeviceID = SystemRecord.DeviceID
+        Charger2Record.StateID = SystemRecord.StateID
         GENIUS_DATA.Chargers.Rows.Add(Charger2Record)
     End Sub
 
@@ -283,7 +288,7 @@ Public Class CommsGenius
     End Sub
 
     ''' <summary>
-    ''' Only Read and ReadTestData reuse an existing row; Write and WriteTestData always add new
+    ''' Each state reuses its existing row, ReadTestData the test row; a state without one gets new
     ''' system and charger rows. A charger 2 row is added only for the CG device. The test rows are
     ''' created only once per instance.
     ''' </summary>
@@ -298,7 +303,7 @@ Public Class CommsGenius
         End If
 
         Select Case StateID
-            Case StateIDenum.Read
+            Case StateIDenum.Read, StateIDenum.Write, StateIDenum.WriteTestData
 
                 SystemRecord = GENIUS_DATA.SystemData.FindBySystemIDDeviceIDStateID(SystemGUID, DeviceID, StateID)
             Case StateIDenum.ReadTestData
@@ -321,9 +326,9 @@ Public Class CommsGenius
                 AddCharger2()
             End If
         Else
-            Charger1Record = GENIUS_DATA.Chargers.FindByChargerIDSystemIDDeviceIDStateID(1, SystemGUID, DeviceID, StateID)
+            Charger1Record = GENIUS_DATA.Chargers.FindByChargerIDSystemIDDeviceIDStateID(1, SystemRecord.SystemID, DeviceID, StateID)
             If clDeviceID = DeviceIDenum.CG Then
-                Charger2Record = GENIUS_DATA.Chargers.FindByChargerIDSystemIDDeviceIDStateID(2, SystemGUID, DeviceID, StateID)
+                Charger2Record = GENIUS_DATA.Chargers.FindByChargerIDSystemIDDeviceIDStateID(2, SystemRecord.SystemID, DeviceID, StateID)
             End If
         End If
 
@@ -871,9 +876,9 @@ Public Class CommsGenius
 
         Reply = SendModbusCommand(FunctionCode, Data, "Reading " & DeviceHex, Success)
         If Not Reply = "" Then
-            ' Two hex characters make one byte, so the count read at offset 12 is doubled to give
-            ' the text length in characters.
-            Dim BytesRemaining As Integer = CType(Reply.Substring(12, 2), Double) * 2
+            ' Two hex characters make one byte, so the hex count read at offset 12 is doubled to
+            ' give the text length in characters.
+            Dim BytesRemaining As Integer = ConvertHexToInt(Reply.Substring(12, 2)) * 2
             Reply = UnencodeToString(Reply.Substring(14, BytesRemaining))
             SystemRecord.SI07CPIRev = Reply
         End If
@@ -1923,7 +1928,14 @@ Public Class CommsGenius
         BurnStatusPercent = 75
         RaiseEvent CommStatusChanged()
 
-        CodeBuffer = My.Computer.FileSystem.ReadAllText(FileName)
+        ' A file that cannot be read fails the update, and a last line without CR LF gets one.
+        Try
+            CodeBuffer = My.Computer.FileSystem.ReadAllText(FileName)
+        Catch ex As Exception
+            CodeBuffer = ""
+            CodeBurnSuccess = False
+        End Try
+        If Not CodeBuffer.EndsWith(vbCrLf) Then CodeBuffer &= vbCrLf
 
         FLen = CodeBuffer.Length
         ' The loop stops once five or fewer characters remain, so a trailing line break or short
@@ -1935,8 +1947,7 @@ Public Class CommsGenius
             End If
 
             ' The search starts at index 1, and each line is cut at its CR LF pair with two
-            ' characters removed along with it. Every line, including the last, is expected to end
-            ' in CR LF.
+            ' characters removed along with it.
             CodeLineNum = CodeBuffer.IndexOf(vbCrLf, 1)
             CodeLine = CodeBuffer.Substring(0, CodeLineNum)
             CodeBuffer = CodeBuffer.Remove(0, CodeLineNum + 2)

@@ -308,7 +308,7 @@ Public Class ProtocolTemplate
 
     Public Overridable Sub SetCompleteData()
         If clSendCommandChars = ConvertByteToHex(&H2B) Then
-            clDataComplete = clDataReceived.Substring(18, clRecPayloadCount)    ' 8401043A315900018A01AC,3399
+            clDataComplete = clDataReceived.Substring(16, clRecPayloadCount)    ' 8401043A315900018A01AC,3399
         Else
             clDataComplete = clDataReceived.Substring(18, clRecPayloadCount)
         End If

@@ -252,7 +252,7 @@ Partial Public Class dsGenius
             Me.columnST09HighDcAlarmPerCell.Caption = "ST"
             Me.columnST09HighDcAlarmPerCell.DefaultValue = CType(24500,UShort)
             Me.columnST10OvShutdownPerCell.Caption = "ST"
-            Me.columnST10OvShutdownPerCell.DefaultValue = CType(21750,UShort)
+            Me.columnST10OvShutdownPerCell.DefaultValue = CType(25000,UShort)
             Me.columnST11BatteryDischargeAlarmPerCell.Caption = "ST"
             Me.columnST11BatteryDischargeAlarmPerCell.DefaultValue = CType(20500,UShort)
             Me.columnST12LowDcAlarmPerCell.Caption = "ST"

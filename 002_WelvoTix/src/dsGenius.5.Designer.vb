@@ -512,7 +512,7 @@ Partial Public Class dsGenius
         Public Property SystemID() As System.Guid
             Get
                 Dim value As Object = Me(Me.tableChargers.SystemIDColumn)
-                If (value Is Nothing) Then
+                If (value Is Global.System.DBNull.Value) Then
                     Return CType(Nothing,Global.System.Guid)
                 Else
                     Return CType(value,Global.System.Guid)

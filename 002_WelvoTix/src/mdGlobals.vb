@@ -85,7 +85,7 @@ Public Module mdGlobals
         For Each ColIndex In DT.Columns
             Select Case ColIndex.DataType.ToString
                 Case GetType(UInt32).ToString
-                    RawData &= ConvertUInt32ToHex(CUShort(NewDR(ColIndex)))
+                    RawData &= ConvertUInt32ToHex(CUInt(NewDR(ColIndex)))
                     StartIndex += 8
                 Case GetType(UInt16).ToString
                     RawData &= ConvertUIntToHex(CUShort(NewDR(ColIndex)))
@@ -189,7 +189,7 @@ Public Module mdGlobals
         Return System.Convert.ToUInt32(Hex, 16)
     End Function
 
-    Public Function ConvertUInt32ToHex(ByVal Uint As UInt16) As String
+    Public Function ConvertUInt32ToHex(ByVal Uint As UInt32) As String
         Return Uint.ToString("X8")
     End Function
 
@@ -207,7 +207,7 @@ Public Module mdGlobals
     End Function
 
     Public Function ConvertStringToHex(ByVal Str As String) As String
-        Return Hex(Asc(Str))
+        Return Hex(Asc(Str)).PadLeft(2, "0"c)
     End Function
 
     Public Function ConvertHexToByte(ByVal Hex As String) As Byte
@@ -258,7 +258,7 @@ Public Module mdGlobals
         Dim Decoded As String = ""
         Dim Ar() As Byte = Nothing
         Dim Length As Integer = EncodedString.Length
-        ReDim Ar(Length)
+        ReDim Ar(Length \ 2 - 1)
         For CurrentPosition = 0 To Length - 1 Step 2
             Ar(CType(CurrentPosition / 2, Integer)) = ConvertHexToByte(EncodedString.Substring(CurrentPosition, 2))
         Next
@@ -267,7 +267,7 @@ Public Module mdGlobals
 
     Public Function ConvertFromBytes(ByVal Bytes() As Byte) As String
         Dim Encoded As String = ""
-        For CurrentPosition As Integer = 1 To Bytes.GetUpperBound(0)
+        For CurrentPosition As Integer = 1 To Bytes.Length
             Encoded &= ConvertByteToHex(Bytes(CurrentPosition - 1))
         Next
         Return Encoded

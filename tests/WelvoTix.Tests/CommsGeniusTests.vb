@@ -59,6 +59,37 @@ Public Class CommsGeniusTests
     End Sub
 
     <Fact>
+    Public Sub StateID_TakesTheRowsOfThatState()
+        Dim CG As New CommsGenius()
+        Dim WriteRecord = CG.SystemRecord
+        CG.StateID = CommsGenius.StateIDenum.ReadTestData
+        CG.StateID = CommsGenius.StateIDenum.ReadTestData
+        Assert.Same(CG.SystemTestRecord, CG.SystemRecord)
+        Assert.Same(CG.ChargerTestRecord, CG.Charger1Record)
+
+        CG.StateID = CommsGenius.StateIDenum.Read
+        Assert.Equal(CommsGenius.StateIDenum.Read, CType(CG.Charger2Record.StateID, CommsGenius.StateIDenum))
+        ' A new row's own defaults keep every interlock.
+        Assert.Equal("", CG.InterlockTest())
+
+        CG.StateID = CommsGenius.StateIDenum.Write
+        Assert.Same(WriteRecord, CG.SystemRecord)
+    End Sub
+
+    <Fact>
+    Public Sub HexConverters_KeepEveryByteAndDigit()
+        Assert.Equal("0AFF", ConvertFromBytes(ConvertToBytes("0AFF")))
+        Assert.Equal(2, ConvertToBytes("0AFF").Length)
+        Assert.Equal("094C", EncodeToString(Chr(9) & "L"))
+
+        Dim Table As New DataTable
+        Table.Columns.Add("Count", GetType(UInt32))
+        Dim Raw As String = ""
+        SerializeDataFromDR(Table.Rows.Add(70000UI), Raw)
+        Assert.Equal("00011170", Raw)
+    End Sub
+
+    <Fact>
     Public Sub OffLine_ACommandEndsInCommErrorWithoutAnException()
         Dim CG As New CommsGenius()
         Dim Errors As Integer = 0

@@ -24,6 +24,7 @@ Public Class OnlineTests
         Assert.NotEqual("", CG.SystemRecord.SI02SerialNumber)
         Assert.NotEqual("", CG.Charger1Record.CISSerialNum)
         Assert.True(CG.SystemRecord.ST23CellCount > 0)
+        Assert.Equal("V1.07 B0142", CG.SystemRecord.SI07CPIRev)
         CG.CloseConnectPort()
     End Sub
 
@@ -113,6 +114,14 @@ Public Class OnlineTests
 
         Assert.False(CG.CodeBurn(Bad))
         Assert.Contains("Firmware Update Failure", Statuses)
+        Assert.True(CG.Ping())
+
+        ' A file that cannot be read fails the update, and the board stays in its bootloader until
+        ' the next one; a last line without CR LF is sent.
+        Assert.False(CG.CodeBurn(Good & ".missing"))
+        Assert.Equal("Firmware Update Failure", Statuses.Last)
+        File.WriteAllText(Good, File.ReadAllText(Good).TrimEnd())
+        Assert.True(CG.CodeBurn(Good))
         Assert.True(CG.Ping())
         File.Delete(Good)
         File.Delete(Bad)

@@ -36,4 +36,13 @@ Public Class UsbCableTests
         Cable.DataReceived = ":028302" & "F130"
         Assert.Equal(ProtocolTemplate.ResponseStatusEnum.Illegal_Data_Address, Cable.Successful)
     End Sub
+
+    <Fact>
+    Public Sub ReadDeviceIdReply_InTheTemplatesFraming_IsCompleteAtItsLength()
+        Dim Template As New ProtocolTemplate
+        Template.NewCommand("2B", "0E04C0", "Reading CPI Revision")
+        ' Header up to the command, then 0E 04 01 00 00 01 and object C0 of four characters.
+        Template.DataReceived = "000100000010022B" & "0E0401000001C004" & "312E3037"
+        Assert.Equal(ProtocolTemplate.ReceiveStateEnum.ReadyToProcess, Template.ReceiveState)
+    End Sub
 End Class
