@@ -1,6 +1,6 @@
 Public Class fmAlarmStatus
     Private Sub Form_Closing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        My.Settings.fmAlarmStatusLocation = Me.Location
+        If Me.WindowState = FormWindowState.Normal Then My.Settings.fmAlarmStatusLocation = Me.Location
         ' Remembers whether the dialog was open via the main form's menu check state.
         My.Settings.fmAlarmStatusOpen = MAIN_FORM.AlarmStatusToolStripMenuItem.Checked
     End Sub
@@ -169,24 +169,28 @@ Public Class fmAlarmStatus
         s = "Percentage"
         SpinLock = True
 
-        With sender
-            .selectedindex = .selectedindex
-            ' The target box names are derived by replacing the "Percentage" suffix with 1 and 2,
-            ' giving LowCurrentAlarmSetpoint1 and 2. If either is renamed, Find returns an empty
-            ' array and indexing (0) throws.
-            s1 = .name.Substring(0, .name.Length - s.Length) & "1"
-            s2 = .name.Substring(0, .name.Length - s.Length) & "2"
-            ' Below index 49 the box shows amps = rating * percent / 100; a rating of 200 at "45"
-            ' shows 90. Otherwise it shows "Disabled".
-            If .selectedindex < 49 Then
-                Me.GroupBox8.Controls.Find(s1, False)(0).Text = Me.CurRating1.Text * .selecteditem / 100
-                Me.GroupBox8.Controls.Find(s2, False)(0).Text = Me.CurRating2.Text * .selecteditem / 100
-            Else
-                Me.GroupBox8.Controls.Find(s1, False)(0).Text = "Disabled"
-                Me.GroupBox8.Controls.Find(s2, False)(0).Text = "Disabled"
-            End If
-        End With
-        SpinLock = False
+        ' SpinLock is released even when a rating that is not a number makes the product throw.
+        Try
+            With sender
+                .selectedindex = .selectedindex
+                ' The target box names are derived by replacing the "Percentage" suffix with 1 and 2,
+                ' giving LowCurrentAlarmSetpoint1 and 2. If either is renamed, Find returns an empty
+                ' array and indexing (0) throws.
+                s1 = .name.Substring(0, .name.Length - s.Length) & "1"
+                s2 = .name.Substring(0, .name.Length - s.Length) & "2"
+                ' Below index 49 the box shows amps = rating * percent / 100; a rating of 200 at "45"
+                ' shows 90. Otherwise it shows "Disabled".
+                If .selectedindex < 49 Then
+                    Me.GroupBox8.Controls.Find(s1, False)(0).Text = Me.CurRating1.Text * .selecteditem / 100
+                    Me.GroupBox8.Controls.Find(s2, False)(0).Text = Me.CurRating2.Text * .selecteditem / 100
+                Else
+                    Me.GroupBox8.Controls.Find(s1, False)(0).Text = "Disabled"
+                    Me.GroupBox8.Controls.Find(s2, False)(0).Text = "Disabled"
+                End If
+            End With
+        Finally
+            SpinLock = False
+        End Try
     End Sub
     Private Sub chkDualChargers_CheckedChanged(sender As Object, e As EventArgs) Handles chkDualChargers.CheckedChanged
         Call UpdateDualChargers()

@@ -1,7 +1,7 @@
 Public Class fmBatteryCheck
     Private Sub Form_Closing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) _
             Handles Me.FormClosing
-        My.Settings.fmBatteryRedundancyCheckLocation = Me.Location
+        If Me.WindowState = FormWindowState.Normal Then My.Settings.fmBatteryRedundancyCheckLocation = Me.Location
         My.Settings.fmBatteryRedundancyCheckOpen = MAIN_FORM.BatteryRedundancyCheckToolStripMenuItem.Checked
 
     End Sub

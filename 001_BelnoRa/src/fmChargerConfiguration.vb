@@ -1,7 +1,7 @@
 Public Class fmChargerConfiguration
 #Region "Form Event Handlers"
     Private Sub Form_Closing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        My.Settings.fmChargerConfigLocation = Me.Location
+        If Me.WindowState = FormWindowState.Normal Then My.Settings.fmChargerConfigLocation = Me.Location
         ' The open state comes from the main menu's check mark, not from this form.
         My.Settings.fmChargerConfigOpen = MAIN_FORM.ChargerConfigToolStripMenuItem.Checked
     End Sub
@@ -32,6 +32,7 @@ Public Class fmChargerConfiguration
     Public Overrides Sub btnRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         CG.SystemSettings(False)
         CG.ReadChargerInfoStrings(WelvoTix.CommsGenius.ChargerIDEnum.Charger1)
+        If Me.chkDualChargers.Checked Then CG.ReadChargerInfoStrings(WelvoTix.CommsGenius.ChargerIDEnum.Charger2)
     End Sub
 
     Public Overrides Sub btnWrite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -2,7 +2,7 @@ Public Class fmClock
     Inherits SettingsTemplate
 
     Private Sub fmClock_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        My.Settings.fmClockLocation = Me.Location
+        If Me.WindowState = FormWindowState.Normal Then My.Settings.fmClockLocation = Me.Location
         ' The open flag comes from the main form's Clock menu check, as it stands when this window
         ' closes.
         My.Settings.fmClockOpon = mdGlobals.MAIN_FORM.ClockToolStripMenuItem.Checked

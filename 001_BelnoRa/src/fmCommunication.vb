@@ -1,7 +1,7 @@
 Public Class fmCommunication : Inherits SettingsTemplate
 
     Private Sub Form_Closing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        My.Settings.fmCommunicationLocation = Me.Location
+        If Me.WindowState = FormWindowState.Normal Then My.Settings.fmCommunicationLocation = Me.Location
         My.Settings.fmCommunicationOpen = MAIN_FORM.CommunicationToolStripMenuItem.Checked
     End Sub
 
@@ -120,6 +120,7 @@ Public Class fmCommunication : Inherits SettingsTemplate
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Dim frmphd As New ProtocolHelpDia
         frmphd.ShowDialog()
+        frmphd.Dispose()
     End Sub
 
     ''' <summary>

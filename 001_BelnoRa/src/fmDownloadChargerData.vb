@@ -7,7 +7,7 @@ Public Class fmDownloadChargerData
     ''' reopen next time.
     ''' </summary>
     Private Sub Form_Closing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        My.Settings.fmDownloadChargerDataLocation = Me.Location
+        If Me.WindowState = FormWindowState.Normal Then My.Settings.fmDownloadChargerDataLocation = Me.Location
         My.Settings.fmDownloadChargerDataOpen = MAIN_FORM.DownloadChargerDataToolStripMenuItem.Checked
     End Sub
 

@@ -9,7 +9,7 @@ Public Class fmMeters
     ''' The open state is read from the main form's menu item, not from this window.
     ''' </summary>
     Private Sub Form_Closing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        My.Settings.fmMetersLocation = Me.Location
+        If Me.WindowState = FormWindowState.Normal Then My.Settings.fmMetersLocation = Me.Location
         My.Settings.fmMetersOpen = MAIN_FORM.MetersToolStripMenuItem.Checked
     End Sub
 

@@ -18,7 +18,7 @@ Public Class fmOperatingMode
         ReadTimer.Enabled = False
 
         'Save form location in global settings
-        My.Settings.fmOperatingModeLocation = Me.Location
+        If Me.WindowState = FormWindowState.Normal Then My.Settings.fmOperatingModeLocation = Me.Location
 
         'Save if the form was open closed the last time the program was running
         My.Settings.fmOperatingModeOpen = MAIN_FORM.OperatingModeToolStripMenuItem.Checked

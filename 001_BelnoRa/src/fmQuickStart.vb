@@ -2,7 +2,7 @@ Public Class fmQuickStart
     Private Sub fmQuickStart_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         QuickStartForm = Nothing
         ' Stored here so the next Load reopens it in place.
-        My.Settings.fmQuickStartLocation = Me.Location
+        If Me.WindowState = FormWindowState.Normal Then My.Settings.fmQuickStartLocation = Me.Location
     End Sub
 
     Private Sub fmQuickStart_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -40,8 +40,8 @@ Public Class fmSettings
 
             s = Environment.GetCommandLineArgs(1).ToString
 
-            ' The check is case-sensitive and looks only at the ending.
-            If s.EndsWith("cgs") Then
+            ' The check ignores case and looks at the extension.
+            If s.ToLower.EndsWith("." & CommsGeniusSetupFileExtension) Then
                 My.Settings.DefaultSaveFile = s
 
             Else

@@ -10,7 +10,7 @@ Public Class fmSystemEqualize
     End Sub
 
     Private Sub Form_Closing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        My.Settings.fmSystemEqualizeLocation = Me.Location
+        If Me.WindowState = FormWindowState.Normal Then My.Settings.fmSystemEqualizeLocation = Me.Location
         ' Stores the menu item's checked state, not whether this window is visible.
         My.Settings.fmSystemEqualizeOpen = MAIN_FORM.SystemEqualizeToolStripMenuItem.Checked
     End Sub

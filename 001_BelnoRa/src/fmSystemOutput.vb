@@ -18,7 +18,7 @@ Public Class fmSystemOutput
 
     'Unload the form
     Private Sub Form_Closing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        My.Settings.fmSystemOutputLocation = Me.Location
+        If Me.WindowState = FormWindowState.Normal Then My.Settings.fmSystemOutputLocation = Me.Location
         ' The menu item's check state is saved so the form's open state carries to the next run.
         My.Settings.fmSystemOutputOpen = MAIN_FORM.SystemOutputToolStripMenuItem.Checked
     End Sub
@@ -116,11 +116,14 @@ Public Class fmSystemOutput
         ' index throws.
         ctlname1 = ctl.Name.Substring(0, ctl.Name.Length - str.Length) & "1"
         ctlname2 = ctl.Name.Substring(0, ctl.Name.Length - str.Length) & "2"
-        ' The rating text is converted to a number implicitly, so non-numeric text throws here; a
-        ' rating of 50 at 105% shows 52.5.
-        gbCurrentLimit.Controls.Find(ctlname1, False)(0).Text = CurRating1.Text * Convert.ToDouble(ctl.Value) / 100
-        gbCurrentLimit.Controls.Find(ctlname2, False)(0).Text = CurRating2.Text * Convert.ToDouble(ctl.Value) / 100
-        SpinLock = False
+        ' The rating text is converted to a number implicitly, so non-numeric text throws here,
+        ' after which SpinLock is still released; a rating of 50 at 105% shows 52.5.
+        Try
+            gbCurrentLimit.Controls.Find(ctlname1, False)(0).Text = CurRating1.Text * Convert.ToDouble(ctl.Value) / 100
+            gbCurrentLimit.Controls.Find(ctlname2, False)(0).Text = CurRating2.Text * Convert.ToDouble(ctl.Value) / 100
+        Finally
+            SpinLock = False
+        End Try
     End Sub
 #End Region
 

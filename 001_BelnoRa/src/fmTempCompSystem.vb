@@ -6,7 +6,7 @@ Imports WelvoTix
 Public Class fmTempCompSystem
 
     Private Sub Form_Closing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        My.Settings.fmTempCompSystemLocation = Me.Location
+        If Me.WindowState = FormWindowState.Normal Then My.Settings.fmTempCompSystemLocation = Me.Location
         My.Settings.fmTempCompSystemOpen = MAIN_FORM.TempCompSystemToolStripMenuItem.Checked
     End Sub
 

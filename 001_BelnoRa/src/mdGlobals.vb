@@ -165,6 +165,7 @@ Module mdGlobals
             Dim b As New SolidBrush(Me.ForeColor)
             ' Draw the string on the Form using the brush.
             e.Graphics.DrawString(Me.Text, Me.Font, b, 0, 0)
+            b.Dispose()
         End Sub
 
         ''' <summary>
@@ -183,6 +184,7 @@ Module mdGlobals
 
         Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
             Dim b As New SolidBrush(Me.ForeColor)
+            b.Dispose()
         End Sub
 
         Public Sub New()
@@ -200,6 +202,7 @@ Module mdGlobals
             If Me.Value = 51 Then
                 Me.Text = "Disabled"
             End If
+            b.Dispose()
         End Sub
 
         ''' <summary>
@@ -378,7 +381,7 @@ Module mdGlobals
 
         If Path = "" Then
             Return ""
-        ElseIf Path.Substring(1, 1) = ":" Then
+        ElseIf Mid(Path, 2, 1) = ":" Then
             Return Path
         ElseIf Path.StartsWith("\\") Then
             Return Path
@@ -391,7 +394,7 @@ Module mdGlobals
 
         If Path = "" Then
             Return ""
-        ElseIf Path.Substring(1, 1) = ":" Then
+        ElseIf Mid(Path, 2, 1) = ":" Then
             Return Path
         ElseIf Path.StartsWith("\\") Then
             Return Path

@@ -25,6 +25,17 @@ Public Class SettingsWindowTests
         MAIN_FORM.Dispose()
     End Sub
 
+    ' Another View window, opened as Equalize is above.
+    Private Function Open(Of T As {SettingsTemplate, New})(ByVal ID As FormEnum) As T
+        Dim Main = MAIN_FORM
+        MAIN_FORM = Nothing
+        Dim Window As New T
+        Window.FormID = ID
+        Window.Show()
+        MAIN_FORM = Main
+        Return Window
+    End Function
+
     <Fact>
     Public Sub ViewWindow_ShowsTheRecordScaledAndWritesAChangeBack()
         Assert.Equal(CG.SystemRecord.ST02EqualizeSetpointPerCell / 10000D, Equalize.EqualizeSetpoint2PerCell.Value)
@@ -45,6 +56,38 @@ Public Class SettingsWindowTests
         CG.SystemRecord.ST01FloatSetpointPerCell = Float
         Equalize.RefreshSpins()
         Assert.NotEqual(Drawing.Color.Red, Spin.BackColor)
+    End Sub
+
+    <Fact>
+    Public Sub CurrentReadouts_GoOnAfterARatingThatIsNotANumber()
+        Dim Output = Open(Of fmSystemOutput)(FormEnum.fmSystemOutput)
+        Assert.ThrowsAny(Of InvalidCastException)(Sub() Output.CurRating1.Text = "")
+        Output.CurRating1.Text = "37"
+        Assert.Equal(CStr(37 * Convert.ToDouble(Output.CurrentLimitSetpointPercentage.Value) / 100), Output.CurrentLimitSetpoint1.Text)
+        Output.Dispose()
+
+        Dim Alarms = Open(Of fmAlarmStatus)(FormEnum.fmAlarmStatus)
+        Alarms.LowCurrentAlarmSetpointPercentage.SelectedItem = "5"
+        Assert.ThrowsAny(Of InvalidCastException)(Sub() Alarms.CurRating1.Text = "")
+        Alarms.CurRating1.Text = "37"
+        Assert.Equal(CStr(37 * 5 / 100), Alarms.LowCurrentAlarmSetpoint1.Text)
+        Alarms.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ChargerConfigurationRead_OfDualChargers_ShowsTheSecondCharger()
+        CG = New CommsGenius(Environment.GetEnvironmentVariable("CHARGER_PORT"))
+        dvSystemData = CG.dvSystemData
+        dvCharger1 = CG.dvCharger1
+        dvCharger2 = CG.dvCharger2
+        Dim Config = Open(Of fmChargerConfiguration)(FormEnum.fmChargerConfiguration)
+        Config.chkDualChargers.Checked = True
+        Config.ValidateChildren()
+        Config.btnRead_Click(Nothing, Nothing)
+        CG.CloseConnectPort()
+
+        Assert.Equal("SN2403-0158", Config.ChargerSerialNumber2.Text)
+        Config.Dispose()
     End Sub
 
     <Fact>
