@@ -11,12 +11,7 @@ Public Class SettingsWindowTests
         dvSystemData = CG.dvSystemData
         dvCharger1 = CG.dvCharger1
         dvCharger2 = CG.dvCharger2
-        ' As GeniusMain.LoadFormMenuItem_Click opens a View window, but on its own: the main
-        ' window is not shown, so that its Load (the getting-started dialog) does not run.
-        MAIN_FORM = Nothing
-        Equalize = New fmSystemEqualize
-        Equalize.FormID = FormEnum.fmSystemEqualize
-        Equalize.Show()
+        Equalize = Open(Of fmSystemEqualize)(FormEnum.fmSystemEqualize)
         MAIN_FORM = New GeniusMain
     End Sub
 
@@ -25,7 +20,8 @@ Public Class SettingsWindowTests
         MAIN_FORM.Dispose()
     End Sub
 
-    ' Another View window, opened as Equalize is above.
+    ' As GeniusMain.LoadFormMenuItem_Click opens a View window, but on its own: the main window is
+    ' not shown, so that its Load (the getting-started dialog) does not run.
     Private Function Open(Of T As {SettingsTemplate, New})(ByVal ID As FormEnum) As T
         Dim Main = MAIN_FORM
         MAIN_FORM = Nothing
