@@ -573,12 +573,12 @@ Public Class CommsGenius
     Public ReadOnly Property StatusPercent() As Integer
         Get
             If Not (ProtocolConnection.BurnMode) Then
-                ' With no multi-step run active, the percentage follows CommStatus / 17 alone. In
-                ' a run, finished steps count fully and the current step adds its share. For
-                ' example, step 3 of 19 starts at 100 x 2/19 (about 10.5) and adds up to 100/19
-                ' (about 5.3) more, scaled by CommStatus / 17.
-                If MultiCommandMaxStep = 0 Then : Return 100 * ProtocolConnection.CommStatus / 17
-                Else : Return 100 * ((MultiCommandCurrentStep - 1) / MultiCommandMaxStep) + (100 / MultiCommandMaxStep) * ProtocolConnection.CommStatus / 17
+                ' With no multi-step run active, the percentage follows CommStatus against
+                ' Communication_Successful alone. In a run, finished steps count fully and the
+                ' current step adds its share. For example, step 3 of 19 starts at 100 x 2/19
+                ' (about 10.5) and adds up to 100/19 (about 5.3) more, scaled the same way.
+                If MultiCommandMaxStep = 0 Then : Return 100 * ProtocolConnection.CommStatus / ProtocolTemplate.CommStatusEnum.Communication_Successful
+                Else : Return 100 * ((MultiCommandCurrentStep - 1) / MultiCommandMaxStep) + (100 / MultiCommandMaxStep) * ProtocolConnection.CommStatus / ProtocolTemplate.CommStatusEnum.Communication_Successful
                 End If
             Else
                 Return BurnStatusPercent
@@ -838,12 +838,11 @@ Public Class CommsGenius
     End Function
 
     Public Function Ping() As Boolean
-        Dim Data, FunctionCode, AddressHex, DeviceHex, Reply As String
+        Dim Data, FunctionCode, AddressHex, CommandDesc, Reply As String
         Dim Success As Boolean
-        Dim FCnt As Byte = 0
         Reply = ""
 
-        DeviceHex = "Pinging ModBus Port"
+        CommandDesc = "Pinging ModBus Port"
         ModBusName = ""
 
         ' The same identification request for object 0.
@@ -851,7 +850,7 @@ Public Class CommsGenius
         AddressHex = ConvertUIntToHex(1)
         Data = ConvertByteToHex(14) & ConvertByteToHex(4) & ConvertByteToHex(0)
 
-        Reply = SendModbusCommand(FunctionCode, Data, "Reading " & DeviceHex, Success)
+        Reply = SendModbusCommand(FunctionCode, Data, "Reading " & CommandDesc, Success)
         If Not Reply = "" Then
             ModBusName = UnencodeToString(Reply.Substring(14, Reply.Length - 14))
         Else
@@ -862,19 +861,18 @@ Public Class CommsGenius
     End Function
 
     Public Function CPIRev() As Boolean
-        Dim Data, FunctionCode, AddressHex, DeviceHex, Reply As String
+        Dim Data, FunctionCode, AddressHex, CommandDesc, Reply As String
 
         Dim Success As Boolean
-        Dim FCnt As Byte = 0
         Reply = ""
 
-        DeviceHex = "CPI Revision"
+        CommandDesc = "CPI Revision"
 
         FunctionCode = ConvertByteToHex(&H2B)
         AddressHex = ConvertUIntToHex(1)
         Data = "0E04C0"
 
-        Reply = SendModbusCommand(FunctionCode, Data, "Reading " & DeviceHex, Success)
+        Reply = SendModbusCommand(FunctionCode, Data, "Reading " & CommandDesc, Success)
         If Not Reply = "" Then
             ' Two hex characters make one byte, so the hex count read at offset 12 is doubled to
             ' give the text length in characters.
@@ -888,13 +886,12 @@ Public Class CommsGenius
     End Function
 
     Public Function Reset() As Boolean
-        Dim FunctionCode, AddressHex, DeviceHex, Data, ByteCount, Reply As String
+        Dim FunctionCode, AddressHex, CommandDesc, Data, ByteCount, Reply As String
         Dim Success As Boolean
-        Dim FCnt As Byte = 0
         AddressHex = ConvertUIntToHex(&H1302)
         Reply = ""
 
-        DeviceHex = "Reseting CPI Board"
+        CommandDesc = "Reseting CPI Board"
 
         ' Function 0x0F writes the single coil at 0x1302 with value 1.
         FunctionCode = ConvertByteToHex(&HF)
@@ -902,7 +899,7 @@ Public Class CommsGenius
         ByteCount = ConvertByteToHex(1)
         Reply = ConvertByteToHex(1)
 
-        SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, DeviceHex, Success)
+        SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, CommandDesc, Success)
         SavePrompt = False
         Return Success
 
@@ -912,31 +909,29 @@ Public Class CommsGenius
     ''' Writes the coil at 0x1303 and clears SavePrompt, which every write branch sets True.
     ''' </summary>
     Public Function Save() As Boolean
-        Dim FunctionCode, AddressHex, DeviceHex, Data, ByteCount, Reply As String
+        Dim FunctionCode, AddressHex, CommandDesc, Data, ByteCount, Reply As String
         Dim Success As Boolean
-        Dim FCnt As Byte = 0
         AddressHex = ConvertUIntToHex(&H1303)
         Reply = ""
 
-        DeviceHex = "Saving"
+        CommandDesc = "Saving"
         FunctionCode = ConvertByteToHex(&HF)
         Data = ConvertUIntToHex(1)
         ByteCount = ConvertByteToHex(1)
         Reply = ConvertByteToHex(1)
 
-        SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, DeviceHex, Success)
+        SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, CommandDesc, Success)
         SavePrompt = False
         Return Success
     End Function
 
     Public Function NetAccess(Optional ByVal Write As Boolean = False) As Boolean
-        Dim FunctionCode, AddressHex, DeviceHex, Data, ByteCount, Reply As String
+        Dim FunctionCode, AddressHex, CommandDesc, Data, ByteCount, Reply As String
         Dim Success As Boolean
-        Dim FCnt As Byte = 0
         AddressHex = ConvertUIntToHex(&H1300)
         Reply = ""
 
-        DeviceHex = "Network Access"
+        CommandDesc = "Network Access"
         If Write = False Then
             FunctionCode = ConvertByteToHex(1)
             Data = ConvertUIntToHex(1)
@@ -944,7 +939,7 @@ Public Class CommsGenius
 
             ' Function 1 reads one coil, and only the reply "01" counts as set. When the read
             ' fails, the field keeps its previous value.
-            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & CommandDesc, Success)
             If Success Then
                 If Reply = "01" Then
                     SystemRecord.SW2NetworkAccess = True
@@ -962,7 +957,7 @@ Public Class CommsGenius
                 Reply = ConvertByteToHex(0)
             End If
 
-            SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, DeviceHex, Success)
+            SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, CommandDesc, Success)
 
         End If
         Return Success
@@ -970,19 +965,18 @@ Public Class CommsGenius
     End Function
 
     Public Function DualChargers(Optional ByVal Write As Boolean = False) As Boolean
-        Dim FunctionCode, AddressHex, DeviceHex, Data, ByteCount, Reply As String
+        Dim FunctionCode, AddressHex, CommandDesc, Data, ByteCount, Reply As String
         Dim Success As Boolean
-        Dim FCnt As Byte = 0
         AddressHex = ConvertUIntToHex(&H1301)
         Reply = ""
 
-        DeviceHex = "Dual Chargers"
+        CommandDesc = "Dual Chargers"
         If Write = False Then
             FunctionCode = ConvertByteToHex(1)
             Data = ConvertUIntToHex(1)
             ByteCount = ConvertByteToHex(1)
 
-            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & CommandDesc, Success)
             If Success Then
                 If Reply = "01" Then
                     SystemRecord.SW1DualChargers = True
@@ -1000,21 +994,21 @@ Public Class CommsGenius
                 Reply = ConvertByteToHex(0)
             End If
 
-            SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, DeviceHex, Success)
+            SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, CommandDesc, Success)
         End If
         Return Success
 
     End Function
 
     Public Function SystemControl(Optional ByVal Write As Boolean = False) As Boolean
-        Dim FunctionCode, AddressHex, DeviceHex, Data, ByteCount, Reply As String
+        Dim FunctionCode, AddressHex, CommandDesc, Data, ByteCount, Reply As String
         Dim Success As Boolean
         Dim HighByte As Byte = 0, LowByte As Byte = 0
 
         AddressHex = ConvertUIntToHex(&H1000)
         Reply = ""
 
-        DeviceHex = "System Control Values"
+        CommandDesc = "System Control Values"
         If Write Then
             FunctionCode = ConvertByteToHex(&HF)
             Data = ConvertUIntToHex(10)
@@ -1036,7 +1030,7 @@ Public Class CommsGenius
             If SystemRecord.SC9RedundancyCheck Then LowByte = LowByte Or 1
             If SystemRecord.SC10EnableDemandAutoEqualize Then LowByte = LowByte Or 2
 
-            SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & ConvertByteToHex(HighByte) & ConvertByteToHex(LowByte), "Writing " & DeviceHex, Success)
+            SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & ConvertByteToHex(HighByte) & ConvertByteToHex(LowByte), "Writing " & CommandDesc, Success)
             SystemRecord.AcceptChanges()
             SavePrompt = True
         Else
@@ -1044,7 +1038,7 @@ Public Class CommsGenius
             ' Sixteen coils are requested, but only the first two bytes (four hex characters) are
             ' decoded.
             Data = ConvertUIntToHex(16)
-            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & CommandDesc, Success)
             If (Not Reply = "") AndAlso Reply.Length >= 4 Then
                 HighByte = ConvertHexToByte(Reply.Substring(0, 2))
                 If HighByte And 1 Then
@@ -1100,20 +1094,20 @@ Public Class CommsGenius
     End Function
 
     Public Function InternalStatus() As Boolean
-        Dim FunctionCode, AddressHex, DeviceHex, Data, Reply As String
+        Dim FunctionCode, AddressHex, CommandDesc, Data, Reply As String
         Dim Success As Boolean
         Dim HighByte As Byte = 0
 
         AddressHex = ConvertUIntToHex(&H0)
         Reply = ""
 
-        DeviceHex = "System Status Values"
+        CommandDesc = "System Status Values"
 
         ' Function 2 reads seven discrete inputs from address 0, all in one byte with bit values 1
         ' to 64.
         FunctionCode = ConvertByteToHex(2)
         Data = ConvertUIntToHex(7)
-        Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & DeviceHex, Success)
+        Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & CommandDesc, Success)
         If Not Reply = "" Then
             HighByte = ConvertHexToByte(Reply.Substring(0, 2))
             If HighByte And 1 Then
@@ -1153,20 +1147,19 @@ Public Class CommsGenius
 
 
     Public Function SystemValue(Optional ByVal Write As Boolean = False) As Boolean
-        Dim FunctionCode, AddressHex, DeviceHex, Data, Reply As String
+        Dim FunctionCode, AddressHex, CommandDesc, Data, Reply As String
         Dim Success As Boolean
-        Dim FCnt As Byte = 0
 
         AddressHex = ConvertUIntToHex(&H2000)
         Reply = ""
 
-        DeviceHex = "System Values"
+        CommandDesc = "System Values"
         If Write Then
 
         Else
             FunctionCode = ConvertByteToHex(4)
             Data = ConvertUIntToHex(16)
-            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & CommandDesc, Success)
             ' Each register is four hex characters, so 16 registers need 64. Only the first four
             ' are stored; SV5 is decoded as signed and the timers as unsigned.
             If (Not Reply = "") AndAlso Reply.Length >= 16 * 4 Then
@@ -1183,14 +1176,13 @@ Public Class CommsGenius
     End Function
 
     Public Overridable Function SystemSettings(Optional ByVal Write As Boolean = False) As Boolean
-        Dim FunctionCode, AddressHex, DeviceHex, Data, ByteCount, Reply As String
+        Dim FunctionCode, AddressHex, CommandDesc, Data, ByteCount, Reply As String
         Dim Success As Boolean
-        Dim FCnt As Byte = 0
 
         AddressHex = ConvertUIntToHex(&H3000)
         Data = ""
 
-        DeviceHex = "System Setting Values"
+        CommandDesc = "System Setting Values"
         If Write Then
             ' In this method Reply holds the register count and Data the payload. The appended
             ' order below must match the register order ST01 to ST22.
@@ -1222,7 +1214,7 @@ Public Class CommsGenius
             Data = Data & ConvertUIntToHex(SystemRecord.ST21RedundancyCheckDuration)
             Data = Data & ConvertUIntToHex(SystemRecord.ST22RedundancyCheckInterval)
 
-            SendModbusCommand(FunctionCode, AddressHex & Reply & ByteCount & Data, "Writing " & DeviceHex, Success)
+            SendModbusCommand(FunctionCode, AddressHex & Reply & ByteCount & Data, "Writing " & CommandDesc, Success)
 
             SystemRecord.AcceptChanges()
             SavePrompt = True
@@ -1231,7 +1223,7 @@ Public Class CommsGenius
             ' Reads 24 registers, including ST23CellCount and ST24BattChemistry, which the write
             ' branch never sends.
             Reply = ConvertUIntToHex(24)
-            Data = SendModbusCommand(FunctionCode, AddressHex & Reply, "Reading " & DeviceHex, Success)
+            Data = SendModbusCommand(FunctionCode, AddressHex & Reply, "Reading " & CommandDesc, Success)
             If (Not Data = "") AndAlso Data.Length >= 24 * 4 Then
 
                 SystemRecord.ST01FloatSetpointPerCell = ConvertHexToUInt(Data.Substring(0, 4))
@@ -1270,17 +1262,16 @@ Public Class CommsGenius
     End Function
 
     Public Function SystemClock(Optional ByVal Write As Boolean = False) As Boolean
-        Dim FunctionCode, AddressHex, DeviceHex, Data, ByteCount, Reply As String
+        Dim FunctionCode, AddressHex, CommandDesc, Data, ByteCount, Reply As String
         Dim Date2 As DateTime
         Dim Success As Boolean
-        Dim FCnt As Byte = 0
         Dim Second As Integer, Minute As Integer, Hour As Integer
         Dim Day As Integer, Month As Integer, Year As Integer
         Dim DayOfWeek As Integer
         AddressHex = ConvertUIntToHex(&H3080)
         Reply = ""
 
-        DeviceHex = "System Clock Values"
+        CommandDesc = "System Clock Values"
         If Write Then
             FunctionCode = ConvertByteToHex(16)
             Data = ConvertUIntToHex(7)
@@ -1305,7 +1296,7 @@ Public Class CommsGenius
             ' The year is sent as an offset from 2000, so 2024 goes out as 24.
             Reply = Reply & ConvertUIntToHex(Date2.Year - 2000)
 
-            SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, "Writing " & DeviceHex, Success)
+            SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, "Writing " & CommandDesc, Success)
 
             SystemRecord.AcceptChanges()
             SavePrompt = True
@@ -1313,7 +1304,7 @@ Public Class CommsGenius
             FunctionCode = ConvertByteToHex(3)
             Data = ConvertUIntToHex(7)
 
-            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & CommandDesc, Success)
             If (Not Reply = "") AndAlso Reply.Length >= 7 * 4 Then
                 Second = ConvertHexToUInt(Reply.Substring(0, 4))
                 Minute = ConvertHexToUInt(Reply.Substring(4, 4))
@@ -1340,14 +1331,13 @@ Public Class CommsGenius
     End Function
 
     Public Function InternalSettings1(Optional ByVal Write As Boolean = False) As Boolean
-        Dim FunctionCode, AddressHex, DeviceHex, Data, ByteCount, Reply As String
+        Dim FunctionCode, AddressHex, CommandDesc, Data, ByteCount, Reply As String
         Dim Success As Boolean
-        Dim FCnt As Byte = 0
 
         AddressHex = ConvertUIntToHex(&HF000)
         Reply = ""
 
-        DeviceHex = "Internal Settings Values 1"
+        CommandDesc = "Internal Settings Values 1"
         If Write Then
             FunctionCode = ConvertByteToHex(16)
             Data = ConvertUIntToHex(4)
@@ -1358,7 +1348,7 @@ Public Class CommsGenius
             Reply = Reply & ConvertUIntToHex(SystemRecord.I103Rs485DataRate)
             Reply = Reply & ConvertUIntToHex(SystemRecord.I104Rs485OnOffDelay)
 
-            SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, "Writing " & DeviceHex, Success)
+            SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, "Writing " & CommandDesc, Success)
 
             SystemRecord.AcceptChanges()
             SavePrompt = True
@@ -1366,7 +1356,7 @@ Public Class CommsGenius
             FunctionCode = ConvertByteToHex(3)
             Data = ConvertUIntToHex(4)
 
-            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & CommandDesc, Success)
             If (Not Reply = "") AndAlso Reply.Length >= 4 * 4 Then
                 SystemRecord.I101NetworkProtocol = ConvertHexToUInt(Reply.Substring(0, 4))
                 SystemRecord.I102Rs485Parity = ConvertHexToUInt(Reply.Substring(4, 4))
@@ -1380,14 +1370,13 @@ Public Class CommsGenius
     End Function
 
     Public Function InternalSettings2(Optional ByVal Write As Boolean = False) As Boolean
-        Dim FunctionCode, AddressHex, DeviceHex, Data, ByteCount, Reply As String
+        Dim FunctionCode, AddressHex, CommandDesc, Data, ByteCount, Reply As String
         Dim Success As Boolean
-        Dim FCnt As Byte = 0
 
         AddressHex = ConvertUIntToHex(&HF010)
         Reply = ""
 
-        DeviceHex = "Internal Settings Values 2"
+        CommandDesc = "Internal Settings Values 2"
         If Write Then
             FunctionCode = ConvertByteToHex(16)
             Data = ConvertUIntToHex(13)
@@ -1410,7 +1399,7 @@ Public Class CommsGenius
             Reply = Reply & ConvertUIntToHex(CType(SystemRecord.I203GatewayAddress.Substring(8, 3), Integer))
             Reply = Reply & ConvertUIntToHex(CType(SystemRecord.I203GatewayAddress.Substring(12, 3), Integer))
             Reply = Reply & ConvertUIntToHex(SystemRecord.I204NetworkTimeOut)
-            SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, "Writing " & DeviceHex, Success)
+            SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, "Writing " & CommandDesc, Success)
 
             SystemRecord.AcceptChanges()
             SavePrompt = True
@@ -1418,7 +1407,7 @@ Public Class CommsGenius
             FunctionCode = ConvertByteToHex(3)
             Data = ConvertUIntToHex(13)
 
-            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & CommandDesc, Success)
             If (Not Reply = "") AndAlso Reply.Length >= 48 Then
                 Dim str As String = ""
                 ' The "000" format pads each octet to three digits, keeping the fixed layout that
@@ -1450,14 +1439,13 @@ Public Class CommsGenius
     End Function
 
     Public Function InternalSettings3(Optional ByVal Write As Boolean = False) As Boolean
-        Dim FunctionCode, AddressHex, DeviceHex, Data, ByteCount, Reply As String
+        Dim FunctionCode, AddressHex, CommandDesc, Data, ByteCount, Reply As String
         Dim Success As Boolean
-        Dim FCnt As Byte = 0
 
         AddressHex = ConvertUIntToHex(&HF030)
         Reply = ""
 
-        DeviceHex = "Internal Settings Values 3"
+        CommandDesc = "Internal Settings Values 3"
         If Write Then
             FunctionCode = ConvertByteToHex(16)
             Data = ConvertUIntToHex(2)
@@ -1467,7 +1455,7 @@ Public Class CommsGenius
             Reply = Reply & ConvertUIntToHex(SystemRecord.I302TcpIpPort)
 
 
-            SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, "Writing " & DeviceHex, Success)
+            SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, "Writing " & CommandDesc, Success)
 
             SystemRecord.AcceptChanges()
             SavePrompt = True
@@ -1475,7 +1463,7 @@ Public Class CommsGenius
             FunctionCode = ConvertByteToHex(3)
             Data = ConvertUIntToHex(2)
 
-            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & CommandDesc, Success)
             If (Not Reply = "") AndAlso Reply.Length >= 2 * 4 Then
                 SystemRecord.I301ModBusSerialAddress1 = ConvertHexToUInt(Reply.Substring(0, 4))
                 SystemRecord.I302TcpIpPort = ConvertHexToUInt(Reply.Substring(4, 4))
@@ -1487,14 +1475,13 @@ Public Class CommsGenius
     End Function
 
     Public Function InternalSettings4(Optional ByVal Write As Boolean = False) As Boolean
-        Dim FunctionCode, AddressHex, DeviceHex, Data, ByteCount, Reply As String
+        Dim FunctionCode, AddressHex, CommandDesc, Data, ByteCount, Reply As String
         Dim Success As Boolean
-        Dim FCnt As Byte = 0
 
         AddressHex = ConvertUIntToHex(&HF040)
         Reply = ""
 
-        DeviceHex = "Internal Settings Values 4"
+        CommandDesc = "Internal Settings Values 4"
         If Write Then
             FunctionCode = ConvertByteToHex(16)
             Data = ConvertUIntToHex(6)
@@ -1514,7 +1501,7 @@ Public Class CommsGenius
             Reply = Reply & ConvertUIntToHex(SystemRecord.I405Dnp3Timeout)
             Reply = Reply & ConvertUIntToHex(SystemRecord.I406DnpRetryCount)
 
-            SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, "Writing " & DeviceHex, Success)
+            SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, "Writing " & CommandDesc, Success)
 
             SystemRecord.AcceptChanges()
             SavePrompt = True
@@ -1522,7 +1509,7 @@ Public Class CommsGenius
             FunctionCode = ConvertByteToHex(3)
             Data = ConvertUIntToHex(6)
 
-            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & CommandDesc, Success)
             If (Not Reply = "") AndAlso Reply.Length >= 6 * 4 Then
                 SystemRecord.I401Dnp3Address = ConvertHexToUInt(Reply.Substring(0, 4))
                 SystemRecord.I402Dnp3Destination = ConvertHexToUInt(Reply.Substring(4, 4))
@@ -1543,12 +1530,11 @@ Public Class CommsGenius
     End Function
 
     Public Function SystemInfoStrings(Optional ByVal Write As Boolean = False) As Boolean
-        Dim FunctionCode, AddressHex, DeviceHex, Data, Reply As String
+        Dim FunctionCode, AddressHex, CommandDesc, Data, Reply As String
         Dim Success As Boolean
-        Dim FCnt As Byte = 0
         Reply = ""
 
-        DeviceHex = "System Info Strings"
+        CommandDesc = "System Info Strings"
         If Write Then
 
         Else
@@ -1559,33 +1545,33 @@ Public Class CommsGenius
             FunctionCode = ConvertByteToHex(&H2B)
             AddressHex = ConvertUIntToHex(6)
             Data = ConvertByteToHex(14) & ConvertByteToHex(4) & ConvertByteToHex(0)
-            Reply = SendModbusCommand(FunctionCode, Data, "Reading " & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, Data, "Reading " & CommandDesc, Success)
             If Not Reply = "" Then
                 SystemRecord.SI01VendorName1 = UnencodeToString(Reply.Substring(14, Reply.Length - 14))
             End If
             Data = ConvertByteToHex(14) & ConvertByteToHex(4) & ConvertByteToHex(1)
-            Reply = SendModbusCommand(FunctionCode, Data, "Reading " & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, Data, "Reading " & CommandDesc, Success)
             If Not Reply = "" Then
                 SystemRecord.SI02SerialNumber = UnencodeToString(Reply.Substring(14, Reply.Length - 14))
             End If
             Data = ConvertByteToHex(14) & ConvertByteToHex(4) & ConvertByteToHex(2)
-            Reply = SendModbusCommand(FunctionCode, Data, "Reading " & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, Data, "Reading " & CommandDesc, Success)
             If Not Reply = "" Then
                 SystemRecord.SI03SoftwareRev = UnencodeToString(Reply.Substring(14, Reply.Length - 14))
             End If
             Data = ConvertByteToHex(14) & ConvertByteToHex(4) & ConvertByteToHex(3)
-            Reply = SendModbusCommand(FunctionCode, Data, "Reading " & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, Data, "Reading " & CommandDesc, Success)
             If Not Reply = "" Then
                 SystemRecord.SI04VendorURL = UnencodeToString(Reply.Substring(14, Reply.Length - 14))
             End If
             Data = ConvertByteToHex(14) & ConvertByteToHex(4) & ConvertByteToHex(4)
-            Reply = SendModbusCommand(FunctionCode, Data, "Reading " & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, Data, "Reading " & CommandDesc, Success)
             If Not Reply = "" Then
                 SystemRecord.SI05ProductName = UnencodeToString(Reply.Substring(14, Reply.Length - 14))
             End If
 
             Data = ConvertByteToHex(14) & ConvertByteToHex(4) & ConvertByteToHex(5)
-            Reply = SendModbusCommand(FunctionCode, Data, "Reading " & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, Data, "Reading " & CommandDesc, Success)
             If Not Reply = "" Then
                 SystemRecord.SI06ModelName = UnencodeToString(Reply.Substring(14, Reply.Length - 14))
             End If
@@ -1595,13 +1581,12 @@ Public Class CommsGenius
     End Function
 
     Public Function BatteryCheck(Optional ByVal Enable As TriState = TriState.UseDefault) As Boolean
-        Dim FunctionCode, AddressHex, DeviceHex, Data, ByteCount, Reply As String
+        Dim FunctionCode, AddressHex, CommandDesc, Data, ByteCount, Reply As String
         Dim Success As Boolean
-        Dim FCnt As Byte = 0
         AddressHex = ConvertUIntToHex(&H1007)
         Reply = ""
 
-        DeviceHex = "Battery Check"
+        CommandDesc = "Battery Check"
 
         ' UseDefault reads the coils, and a reply of exactly "01" returns True. The other values
         ' write two coils from one byte: True sets the first and clears the second, and False
@@ -1611,7 +1596,7 @@ Public Class CommsGenius
             Data = ConvertUIntToHex(2)
             ByteCount = ConvertByteToHex(1)
 
-            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & CommandDesc, Success)
             Return Reply = "01"
 
         Else
@@ -1624,39 +1609,37 @@ Public Class CommsGenius
                 Reply = ConvertByteToHex(0)
             End If
 
-            SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, DeviceHex, Success)
+            SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, CommandDesc, Success)
         End If
         Return Success
 
     End Function
 
     Public Function RedundancyCheck() As Boolean
-        Dim FunctionCode, AddressHex, DeviceHex, Data, ByteCount, Reply As String
+        Dim FunctionCode, AddressHex, CommandDesc, Data, ByteCount, Reply As String
         Dim Success As Boolean
-        Dim FCnt As Byte = 0
         AddressHex = ConvertUIntToHex(&H1008)
         Reply = ""
 
-        DeviceHex = "Redundancy Check"
+        CommandDesc = "Redundancy Check"
 
         FunctionCode = ConvertByteToHex(&HF)
         Data = ConvertUIntToHex(1)
         ByteCount = ConvertByteToHex(1)
         Reply = ConvertByteToHex(1)
 
-        SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, DeviceHex, Success)
+        SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, CommandDesc, Success)
 
         Return Success
     End Function
 
     Public Function Equalize() As Boolean
-        Dim FunctionCode, AddressHex, DeviceHex, Data, ByteCount, Reply As String
+        Dim FunctionCode, AddressHex, CommandDesc, Data, ByteCount, Reply As String
         Dim Success As Boolean
-        Dim FCnt As Byte = 0
         AddressHex = ConvertUIntToHex(&H1004)
         Reply = ""
 
-        DeviceHex = "Equlaize"
+        CommandDesc = "Equlaize"
 
         FunctionCode = ConvertByteToHex(&HF)
         ' Three coils starting at 0x1004 are written from one byte. Equalize sends 1, AutoMode 2
@@ -1665,56 +1648,53 @@ Public Class CommsGenius
         ByteCount = ConvertByteToHex(1)
         Reply = ConvertByteToHex(1)
 
-        SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, DeviceHex, Success)
+        SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, CommandDesc, Success)
 
         Return Success
     End Function
 
     Public Function AutoMode() As Boolean
-        Dim FunctionCode, AddressHex, DeviceHex, Data, ByteCount, Reply As String
+        Dim FunctionCode, AddressHex, CommandDesc, Data, ByteCount, Reply As String
         Dim Success As Boolean
-        Dim FCnt As Byte = 0
         AddressHex = ConvertUIntToHex(&H1004)
         Reply = ""
 
-        DeviceHex = "AutoMode"
+        CommandDesc = "AutoMode"
 
         FunctionCode = ConvertByteToHex(&HF)
         Data = ConvertUIntToHex(3)
         ByteCount = ConvertByteToHex(1)
         Reply = ConvertByteToHex(2)
 
-        SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, DeviceHex, Success)
+        SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, CommandDesc, Success)
 
         Return Success
     End Function
 
     Public Function FloatMode() As Boolean
-        Dim FunctionCode, AddressHex, DeviceHex, Data, ByteCount, Reply As String
+        Dim FunctionCode, AddressHex, CommandDesc, Data, ByteCount, Reply As String
         Dim Success As Boolean
-        Dim FCnt As Byte = 0
         AddressHex = ConvertUIntToHex(&H1004)
         Reply = ""
 
-        DeviceHex = "FloatMode"
+        CommandDesc = "FloatMode"
 
         FunctionCode = ConvertByteToHex(&HF)
         Data = ConvertUIntToHex(3)
         ByteCount = ConvertByteToHex(1)
         Reply = ConvertByteToHex(4)
 
-        SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, DeviceHex, Success)
+        SendModbusCommand(FunctionCode, AddressHex & Data & ByteCount & Reply, CommandDesc, Success)
 
         Return Success
     End Function
 
     Public Function ReadChargerInfoStrings(Optional ByVal ChargerNumber As Integer = 1) As Boolean
-        Dim FunctionCode, AddressHex, DeviceHex, Data, Reply As String
+        Dim FunctionCode, AddressHex, CommandDesc, Data, Reply As String
         Dim Success As Boolean
-        Dim FCnt As Byte = 0
         Reply = ""
 
-        DeviceHex = "Charger " & ChargerNumber & "  Info"
+        CommandDesc = "Charger " & ChargerNumber & "  Info"
 
         If ChargerNumber = 1 Then
             FunctionCode = ConvertByteToHex(&H2B)
@@ -1723,22 +1703,22 @@ Public Class CommsGenius
             ' updated only when its reply reaches the minimum length; otherwise the old value
             ' stays.
             Data = ConvertByteToHex(14) & ConvertByteToHex(4) & ConvertByteToHex(144)
-            Reply = SendModbusCommand(FunctionCode, Data, "Reading Serial Num" & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, Data, "Reading Serial Num" & CommandDesc, Success)
             If Not Reply = "" AndAlso Reply.Length >= 13 * 2 Then
                 Charger1Record.CISSerialNum = UnencodeToString(Reply.Substring(14, Reply.Length - 14))
             End If
             Data = ConvertByteToHex(14) & ConvertByteToHex(4) & ConvertByteToHex(145)
-            Reply = SendModbusCommand(FunctionCode, Data, "Reading Software Rev" & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, Data, "Reading Software Rev" & CommandDesc, Success)
             If Not Reply = "" AndAlso Reply.Length >= 18 * 2 Then
                 Charger1Record.CISSoftRev = UnencodeToString(Reply.Substring(14, Reply.Length - 14))
             End If
             Data = ConvertByteToHex(14) & ConvertByteToHex(4) & ConvertByteToHex(146)
-            Reply = SendModbusCommand(FunctionCode, Data, "Reading Model Number" & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, Data, "Reading Model Number" & CommandDesc, Success)
             If Not Reply = "" AndAlso Reply.Length >= 20 * 2 Then
                 Charger1Record.CISModelNum = UnencodeToString(Reply.Substring(14, Reply.Length - 14))
             End If
             Data = ConvertByteToHex(14) & ConvertByteToHex(4) & ConvertByteToHex(147)
-            Reply = SendModbusCommand(FunctionCode, Data, "Reading Build Date" & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, Data, "Reading Build Date" & CommandDesc, Success)
             If Not Reply = "" AndAlso Reply.Length >= 18 * 2 Then
                 Charger1Record.CISBuildDate = UnencodeToString(Reply.Substring(14, Reply.Length - 14))
             End If
@@ -1748,22 +1728,22 @@ Public Class CommsGenius
             FunctionCode = ConvertByteToHex(&H2B)
             AddressHex = ConvertUIntToHex(6)
             Data = ConvertByteToHex(14) & ConvertByteToHex(4) & ConvertByteToHex(160)
-            Reply = SendModbusCommand(FunctionCode, Data, "Reading Serial Number" & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, Data, "Reading Serial Number" & CommandDesc, Success)
             If Not Reply = "" AndAlso Reply.Length >= 13 * 2 Then
                 Charger2Record.CISSerialNum = UnencodeToString(Reply.Substring(14, Reply.Length - 14))
             End If
             Data = ConvertByteToHex(14) & ConvertByteToHex(4) & ConvertByteToHex(161)
-            Reply = SendModbusCommand(FunctionCode, Data, "Reading Software Rev" & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, Data, "Reading Software Rev" & CommandDesc, Success)
             If Not Reply = "" AndAlso Reply.Length >= 18 * 2 Then
                 Charger2Record.CISSoftRev = UnencodeToString(Reply.Substring(14, Reply.Length - 14))
             End If
             Data = ConvertByteToHex(14) & ConvertByteToHex(4) & ConvertByteToHex(162)
-            Reply = SendModbusCommand(FunctionCode, Data, "Reading Model Number" & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, Data, "Reading Model Number" & CommandDesc, Success)
             If Not Reply = "" AndAlso Reply.Length >= 20 * 2 Then
                 Charger2Record.CISModelNum = UnencodeToString(Reply.Substring(14, Reply.Length - 14))
             End If
             Data = ConvertByteToHex(14) & ConvertByteToHex(4) & ConvertByteToHex(163)
-            Reply = SendModbusCommand(FunctionCode, Data, "Reading Build Date" & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, Data, "Reading Build Date" & CommandDesc, Success)
             If Not Reply = "" AndAlso Reply.Length >= 18 * 2 Then
                 Charger2Record.CISBuildDate = UnencodeToString(Reply.Substring(14, Reply.Length - 14))
             End If
@@ -1773,27 +1753,23 @@ Public Class CommsGenius
     End Function
 
     Public Function ReadChargerStatus(Optional ByVal ChargerNumber As Integer = 1) As Boolean
-        Dim FunctionCode, AddressHex, DeviceHex, Data, Reply As String
+        Dim FunctionCode, AddressHex, CommandDesc, Data, Reply As String
         Dim Bit As Integer
         Dim [Byte] As Byte
         Dim i, j, LastStatus As Integer
         Dim myLastBit As Integer
         Dim Success As Boolean
-        Dim FCount As Byte = 0
         Reply = ""
 
-        DeviceHex = "System Control Valuess"
+        CommandDesc = "System Control Valuess"
         myLastBit = 21
-        ' In this method AddressHex holds the function code (2, read discrete inputs) and
-        ' FunctionCode holds the starting input address. They are passed to SendModbusCommand in
-        ' that order.
-        AddressHex = ConvertByteToHex(2)
+        FunctionCode = ConvertByteToHex(2)
         Data = ConvertUIntToHex(myLastBit)
         If ChargerNumber = 1 Then
             ' Charger 1 inputs start at 256 and charger 2 inputs at 512. Their 21 inputs fit in
             ' three reply bytes.
-            FunctionCode = ConvertUIntToHex(256)
-            Reply = SendModbusCommand(AddressHex, FunctionCode & Data, "Reading " & DeviceHex, Success)
+            AddressHex = ConvertUIntToHex(256)
+            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & CommandDesc, Success)
             If Not Reply = "" Then
                 Dim myBit As Boolean = False
                 ' Inputs arrive packed least significant bit first, eight per byte, and input n
@@ -1817,8 +1793,8 @@ Public Class CommsGenius
                 Charger1Record.AcceptChanges()
             End If
         Else
-            FunctionCode = ConvertUIntToHex(512)
-            Reply = SendModbusCommand(AddressHex, FunctionCode & Data, "Reading " & DeviceHex, Success)
+            AddressHex = ConvertUIntToHex(512)
+            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & CommandDesc, Success)
             If Not Reply = "" Then
                 Dim myBit As Boolean = False
                 For i = 1 To 3
@@ -1842,13 +1818,12 @@ Public Class CommsGenius
 
     Public Function ReadChargerValues(Optional ByVal ChargerNumber As Integer = 1) As Boolean
 
-        Dim FunctionCode, AddressHex, DeviceHex, Data, Reply As String
+        Dim FunctionCode, AddressHex, CommandDesc, Data, Reply As String
 
         Dim Success As Boolean
-        Dim FCount As Byte = 0
         Reply = ""
 
-        DeviceHex = "System Control Valuess"
+        CommandDesc = "System Control Valuess"
 
         FunctionCode = ConvertByteToHex(4)
         ' Eleven input registers, starting at 8448 for charger 1 or 8704 for charger 2. The two
@@ -1856,7 +1831,7 @@ Public Class CommsGenius
         Data = ConvertUIntToHex(11)
         If ChargerNumber = 1 Then
             AddressHex = ConvertUIntToHex(8448)
-            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & CommandDesc, Success)
             If Not Reply = "" AndAlso Reply.Length >= 11 * 4 Then
 
                 Charger1Record.CVRatedOutputVoltage = ConvertHexToUInt(Reply.Substring(0, 4))
@@ -1874,7 +1849,7 @@ Public Class CommsGenius
             End If
         Else
             AddressHex = ConvertUIntToHex(8704)
-            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & DeviceHex, Success)
+            Reply = SendModbusCommand(FunctionCode, AddressHex & Data, "Reading " & CommandDesc, Success)
             If Not Reply = "" AndAlso Reply.Length >= 11 * 4 Then
 
                 Charger2Record.CVRatedOutputVoltage = ConvertHexToUInt(Reply.Substring(0, 4))
@@ -1896,19 +1871,17 @@ Public Class CommsGenius
 
 
     Public Function CodeBurn(ByRef FileName As String) As Boolean
-        Dim DeviceHex, Reply As String
-        Dim CodePtDNP3 As Integer
-        Dim FCount As Byte = 0
+        Dim CommandDesc, Reply As String
+        Dim CodeAddress As Integer
         RaiseEvent CodeBurnStart()
 
         Dim CodeBurnSuccess As Boolean = True
         Dim CodeBuffer, CodeLine As String
-        Dim FLen, CodeLineNum As Integer
-        Dim CodeHead As Short
+        Dim FLen, CodeLineEnd As Integer
 
         Reply = ""
 
-        DeviceHex = "Code Burn"
+        CommandDesc = "Code Burn"
 
         ' BurnMode switches StatusText and StatusPercent to the BurnStatus fields and stops
         ' protocol status events from being forwarded. It must be cleared again at the end, or
@@ -1942,27 +1915,21 @@ Public Class CommsGenius
         ' tail is never sent.
         Do While CodeBuffer.Length > 5
 
-            If CodeBuffer.StartsWith(":00000001FF") Then
-                CodeHead = 1
-            End If
-
             ' The search starts at index 1, and each line is cut at its CR LF pair with two
             ' characters removed along with it.
-            CodeLineNum = CodeBuffer.IndexOf(vbCrLf, 1)
-            CodeLine = CodeBuffer.Substring(0, CodeLineNum)
-            CodeBuffer = CodeBuffer.Remove(0, CodeLineNum + 2)
+            CodeLineEnd = CodeBuffer.IndexOf(vbCrLf, 1)
+            CodeLine = CodeBuffer.Substring(0, CodeLineEnd)
+            CodeBuffer = CodeBuffer.Remove(0, CodeLineEnd + 2)
             ' The And 65535 keeps only the low 16 bits, so a negative result is compared as its
             ' unsigned value. For example, -2048 becomes 63488.
-            CodePtDNP3 = (ConvertHexToInt(CodeLine.Substring(3, 4)) And 65535)
+            CodeAddress = (ConvertHexToInt(CodeLine.Substring(3, 4)) And 65535)
             ' Only lines whose four-character field at offset 3 is below 63488 are sent. Other
             ' lines are dropped without being sent and without affecting the result.
-            If (CodePtDNP3 < 63488) Then
-                Dim HexRecord As String
+            If (CodeAddress < 63488) Then
                 ' Moves the two characters at offsets 7-8 ahead of the four at offsets 3-6, and
                 ' keeps the rest of the line as is. For example, ":LLAAAATT..." becomes
                 ' ":LLTTAAAA...".
-                HexRecord = CodeLine.Substring(0, 3) & CodeLine.Substring(7, 2) & CodeLine.Substring(3, 4) & CodeLine.Remove(0, 9)
-                CodeLine = HexRecord
+                CodeLine = CodeLine.Substring(0, 3) & CodeLine.Substring(7, 2) & CodeLine.Substring(3, 4) & CodeLine.Remove(0, 9)
 
                 BurnStatusText = "Starting Address 0x" & CodeLine.Substring(5, 4)
                 ' Progress is measured in characters consumed. A 1000-character file with 250
