@@ -82,7 +82,7 @@ Public Class ProtocolTemplate
     ''' This is computed once at construction from the initial widths, giving 2 + 4 = 6. Later
     ''' changes to clPayloadCharLength or clCRCCharLength do not update it.
     ''' </summary>
-    Protected clALlCmdCharLength As Integer = clPayloadCharLength + clCRCCharLength
+    Protected clAllCmdCharLength As Integer = clPayloadCharLength + clCRCCharLength
     Protected clCommandDesc As String = ""
     Protected CRCtarget As String = ""
     Protected clSendCommandChars As String = ""
@@ -214,7 +214,7 @@ Public Class ProtocolTemplate
                     resp = clDataReceived.Substring(6, 2)
                     clReceiveState = ReceiveStateEnum.ReadyToProcess
                     clSuccessful = ResponseStatusEnum.Successful
-                    clStatusCode = "A"
+                    clStatusCode = A_success
 
                     ' clRecData is a String, so these assignments store "1" or "2". A status of
                     ' "41" at chars 6-7, or the fixed prefix, gives "1".

@@ -38,7 +38,7 @@ Public Class USB_Cable
         Catch ex As Exception
             ' After a failed open the port is closed, so SendCommand reports
             ' Error_Opening_Connect_Port.
-            DirAppend.Main(ex.ToString + " " + ex.Message.ToString)
+            DirAppend.Main(ex.ToString + " " + ex.Message)
             CloseConnection()
         End Try
 
@@ -97,7 +97,7 @@ Public Class USB_Cable
                 ' Example: a leading "05" gives 10 payload chars and 10+6 = 16 expected chars,
                 ' counting the length field and CRC.
                 clRecPayloadCount = 2 * ConvertHexToInt(clDataReceived.Substring(0, clPayloadCharLength))
-                clExpectedDataLength = clRecPayloadCount + clALlCmdCharLength
+                clExpectedDataLength = clRecPayloadCount + clAllCmdCharLength
             End If
 
         End If
@@ -135,7 +135,7 @@ Public Class USB_Cable
             clRecByteCount = clDataComplete.Substring((clPayloadCharLength + clCMDCharLength), clRecByteCountLength)
 
             If clRecCommandChars = clSendCommandChars Then
-                clStatusCode = "A"
+                clStatusCode = A_success
             Else
                 ' When the echoed command differs, chars 4-5 are read as the device's status code.
                 clStatusCode = clDataComplete.Substring(4, 2)
@@ -154,15 +154,15 @@ Public Class USB_Cable
 
         ' An abort recorded during the wait is kept.
         If clSuccessful <> ResponseStatusEnum.Aborted Then
-            If clRecCRC = calculatedCRC AndAlso clStatusCode = "A" Then
+            If clRecCRC = calculatedCRC AndAlso clStatusCode = A_success Then
                 clSuccessful = ResponseStatusEnum.Successful
 
             ElseIf clRecCRC <> calculatedCRC Then
                 clSuccessful = ResponseStatusEnum.CRC_Error_Master
-            ElseIf clStatusCode <> "A" Then
+            ElseIf clStatusCode <> A_success Then
 
                 Select Case clStatusCode
-                    Case "C"
+                    Case C_error
                         clSuccessful = ResponseStatusEnum.CRC_Error_Slave
                     Case "01"
                         clSuccessful = ResponseStatusEnum.Illegal_Function

@@ -15,7 +15,6 @@ Public Module mdGlobals
 
 #Region "Methods"
 
-    Private i As Integer
     ''' <summary>
     ''' Blocks the calling thread for the given number of milliseconds.
     ''' </summary>
@@ -203,7 +202,7 @@ Public Module mdGlobals
 
     Public Function ConvertHexToString(ByVal Hex As String) As String
         ' Two hex characters give a value from 0 to 255, which maps to a single character.
-        Return CStr(Chr(ConvertHexToUInt(Hex)))
+        Return Chr(ConvertHexToUInt(Hex))
     End Function
 
     Public Function ConvertStringToHex(ByVal Str As String) As String
@@ -229,7 +228,7 @@ Public Module mdGlobals
     Public Function Unencode(ByVal AsciiEncoded As String) As String
         Dim Str As String = ""
         ' Expects an even number of hex characters, each pair giving one character.
-        For i = 0 To CInt((AsciiEncoded.Length / 2) - 1) '0 to the length of the NonAsciiEncoded string divided by 2 - 1
+        For i As Integer = 0 To CInt((AsciiEncoded.Length / 2) - 1) '0 to the length of the NonAsciiEncoded string divided by 2 - 1
             Str &= Chr(ConvertHexToByte(AsciiEncoded.Substring(i * 2, 2)))
         Next
         Return Str
@@ -255,12 +254,11 @@ Public Module mdGlobals
 
     Public Function ConvertToBytes(ByVal EncodedString As String) As Byte()
         Dim CurrentPosition As Integer = 0
-        Dim Decoded As String = ""
         Dim Ar() As Byte = Nothing
         Dim Length As Integer = EncodedString.Length
         ReDim Ar(Length \ 2 - 1)
         For CurrentPosition = 0 To Length - 1 Step 2
-            Ar(CType(CurrentPosition / 2, Integer)) = ConvertHexToByte(EncodedString.Substring(CurrentPosition, 2))
+            Ar(CurrentPosition \ 2) = ConvertHexToByte(EncodedString.Substring(CurrentPosition, 2))
         Next
         Return Ar
     End Function
