@@ -27,7 +27,7 @@ Partial Class GeniusMain
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
         Me.SaveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SaveSettingsAsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.SaveNonVolatalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SaveNonVolatileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator
         Me.OpenSELMEZADefaultSettingFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.NiCadToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -35,7 +35,7 @@ Partial Class GeniusMain
         Me.FloodedLeadAcidToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ExternalStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ViewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ReadOnlySettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MetersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ChargerConfigToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -79,7 +79,7 @@ Partial Class GeniusMain
         Me.MenuStrip1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
         Me.MenuStrip1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.MenuStrip1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.ExternalStripMenuItem, Me.OptionsToolStripMenuItem, Me.ToolsMenuItem1, Me.HelpToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.ViewToolStripMenuItem, Me.OptionsToolStripMenuItem, Me.ToolsMenuItem1, Me.HelpToolStripMenuItem})
         Me.MenuStrip1.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.Flow
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
@@ -89,7 +89,7 @@ Partial Class GeniusMain
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenMenuItem, Me.LoadConfigurationSettingFromCommsGeniusToolStripMenuItem, Me.ToolStripSeparator1, Me.SaveToolStripMenuItem, Me.SaveSettingsAsToolStripMenuItem, Me.SaveNonVolatalToolStripMenuItem, Me.ToolStripSeparator7, Me.OpenSELMEZADefaultSettingFileToolStripMenuItem, Me.ToolStripSeparator3, Me.ExitToolStripMenuItem})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenMenuItem, Me.LoadConfigurationSettingFromCommsGeniusToolStripMenuItem, Me.ToolStripSeparator1, Me.SaveToolStripMenuItem, Me.SaveSettingsAsToolStripMenuItem, Me.SaveNonVolatileToolStripMenuItem, Me.ToolStripSeparator7, Me.OpenSELMEZADefaultSettingFileToolStripMenuItem, Me.ToolStripSeparator3, Me.ExitToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(38, 17)
         Me.FileToolStripMenuItem.Text = "File"
@@ -130,13 +130,13 @@ Partial Class GeniusMain
         Me.SaveSettingsAsToolStripMenuItem.Size = New System.Drawing.Size(411, 22)
         Me.SaveSettingsAsToolStripMenuItem.Text = "Save settings file as . . ."
         '
-        'SaveNonVolatalToolStripMenuItem
+        'SaveNonVolatileToolStripMenuItem
         '
-        Me.SaveNonVolatalToolStripMenuItem.Name = "SaveNonVolatalToolStripMenuItem"
-        Me.SaveNonVolatalToolStripMenuItem.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Alt) _
+        Me.SaveNonVolatileToolStripMenuItem.Name = "SaveNonVolatileToolStripMenuItem"
+        Me.SaveNonVolatileToolStripMenuItem.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Alt) _
                     Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
-        Me.SaveNonVolatalToolStripMenuItem.Size = New System.Drawing.Size(411, 22)
-        Me.SaveNonVolatalToolStripMenuItem.Text = "Save settings to charger(s) via CommsGenius"
+        Me.SaveNonVolatileToolStripMenuItem.Size = New System.Drawing.Size(411, 22)
+        Me.SaveNonVolatileToolStripMenuItem.Text = "Save settings to charger(s) via CommsGenius"
         '
         'ToolStripSeparator7
         '
@@ -179,12 +179,12 @@ Partial Class GeniusMain
         Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(411, 22)
         Me.ExitToolStripMenuItem.Text = "E&xit"
         '
-        'ExternalStripMenuItem
+        'ViewToolStripMenuItem
         '
-        Me.ExternalStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ReadOnlySettingsToolStripMenuItem, Me.MetersToolStripMenuItem, Me.ChargerConfigToolStripMenuItem, Me.ToolStripSeparator6, Me.ToolStripMenuItem1, Me.OperatingModeToolStripMenuItem, Me.ToolStripSeparator2, Me.SettingsToolStripMenuItem, Me.SystemEqualizeToolStripMenuItem, Me.SystemOutputToolStripMenuItem, Me.AlarmStatusToolStripMenuItem, Me.BatteryRedundancyCheckToolStripMenuItem, Me.TempCompSystemToolStripMenuItem, Me.CommunicationToolStripMenuItem, Me.ClockToolStripMenuItem})
-        Me.ExternalStripMenuItem.Name = "ExternalStripMenuItem"
-        Me.ExternalStripMenuItem.Size = New System.Drawing.Size(45, 17)
-        Me.ExternalStripMenuItem.Text = "View"
+        Me.ViewToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ReadOnlySettingsToolStripMenuItem, Me.MetersToolStripMenuItem, Me.ChargerConfigToolStripMenuItem, Me.ToolStripSeparator6, Me.ToolStripMenuItem1, Me.OperatingModeToolStripMenuItem, Me.ToolStripSeparator2, Me.SettingsToolStripMenuItem, Me.SystemEqualizeToolStripMenuItem, Me.SystemOutputToolStripMenuItem, Me.AlarmStatusToolStripMenuItem, Me.BatteryRedundancyCheckToolStripMenuItem, Me.TempCompSystemToolStripMenuItem, Me.CommunicationToolStripMenuItem, Me.ClockToolStripMenuItem})
+        Me.ViewToolStripMenuItem.Name = "ViewToolStripMenuItem"
+        Me.ViewToolStripMenuItem.Size = New System.Drawing.Size(45, 17)
+        Me.ViewToolStripMenuItem.Text = "View"
         '
         'ReadOnlySettingsToolStripMenuItem
         '
@@ -471,7 +471,7 @@ Partial Class GeniusMain
     Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents ToolsMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UpdateFirmwareToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ExternalStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OperatingModeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MetersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SystemEqualizeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -482,7 +482,7 @@ Partial Class GeniusMain
     Friend WithEvents CommunicationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ChargerConfigToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents SaveNonVolatalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveNonVolatileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DualChargersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AllowNetworkAccessToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -51,7 +51,7 @@ Public Class GeniusMain
             OperatingModeToolStripMenuItem.Enabled = False
             My.Settings.fmOperatingModeOpen = False
             LoadConfigurationSettingFromCommsGeniusToolStripMenuItem.Enabled = False
-            SaveNonVolatalToolStripMenuItem.Enabled = False
+            SaveNonVolatileToolStripMenuItem.Enabled = False
         End If
 
         'Hook up dataviews to cg records;
@@ -394,7 +394,7 @@ Public Class GeniusMain
         ReadWrite = False
     End Sub
 
-    Private Sub SaveNonVolatalToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveNonVolatalToolStripMenuItem.Click
+    Private Sub SaveNonVolatileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveNonVolatileToolStripMenuItem.Click
         Dim myresult As DialogResult
         Dim mySaveWarning As fmSaveWarning
 

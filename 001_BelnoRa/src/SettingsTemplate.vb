@@ -1,7 +1,7 @@
 Public Class SettingsTemplate
     Friend TempTb As New TextBox
     Friend FormID As FormEnum = FormEnum.None
-    Friend SysemColor As Color
+    Friend SystemColor As Color
     Friend ToolTip As New ToolTip
     Friend tbCellCount As TextBox
 
@@ -12,7 +12,7 @@ Public Class SettingsTemplate
         Me.BindingContext = New BindingContext
         Me.Hide()
         ' This default back color restores fields after they were marked red.
-        SysemColor = TempTb.BackColor
+        SystemColor = TempTb.BackColor
         ToolTip.AutoPopDelay = 10000
     End Sub
 
@@ -167,31 +167,31 @@ Public Class SettingsTemplate
 
     Friend Sub RefreshSpin(ByRef TempSpin As NumericUpDown)
         Dim SafeMinValue, SafeMaxValue As Double
-        Dim AltMinMax As String = "PerCell"
+        Dim PerCellSuffix As String = "PerCell"
 
-        Dim NameSub As String = TempSpin.DataBindings("Value").BindingMemberInfo.BindingMember
+        Dim FieldName As String = TempSpin.DataBindings("Value").BindingMemberInfo.BindingMember
 
-        CG.InterlockMinMax(NameSub, SafeMinValue, SafeMaxValue)
+        CG.InterlockMinMax(FieldName, SafeMinValue, SafeMaxValue)
         If SafeMinValue = Nothing And SafeMaxValue = Nothing Then 'If Both are Equal 0 Then No Min/Max
-            TempSpin.BackColor = SysemColor
+            TempSpin.BackColor = SystemColor
             ToolTip.SetToolTip(TempSpin, "")
         ElseIf Convert.ToDouble(TempSpin.Value) <= SafeMaxValue And Convert.ToDouble(TempSpin.Value) >= SafeMinValue Then     'PK is Valid
-            TempSpin.BackColor = SysemColor
+            TempSpin.BackColor = SystemColor
             ToolTip.SetToolTip(TempSpin, "")
         Else
             TempSpin.BackColor = Color.Red
-            ToolTip.SetToolTip(TempSpin, NameSub)
+            ToolTip.SetToolTip(TempSpin, FieldName)
         End If
 
         ' Spin names must be at least seven characters long, because the prefix is cut before the
         ' suffix test. A spin named XPerCell writes into the form-level control X.
-        Dim PrimaryKeyName As String = TempSpin.Name.Substring(0, TempSpin.Name.Length - AltMinMax.Length)
-        If TempSpin.Name.EndsWith(AltMinMax) AndAlso tbCellCount IsNot Nothing AndAlso tbCellCount.Text <> "" Then
+        Dim TotalName As String = TempSpin.Name.Substring(0, TempSpin.Name.Length - PerCellSuffix.Length)
+        If TempSpin.Name.EndsWith(PerCellSuffix) AndAlso tbCellCount IsNot Nothing AndAlso tbCellCount.Text <> "" Then
             ' Only direct children of the form are searched, and the first match is used. Example:
             ' cell count 4 and per-cell value 3.5 give 14.
-            Controls.Find(PrimaryKeyName, False)(0).Text = Convert.ToDouble(tbCellCount.Text) * Convert.ToDouble(TempSpin.Value)
-        ElseIf TempSpin.Name.EndsWith(AltMinMax) Then
-            Controls.Find(PrimaryKeyName, False)(0).Text = 0
+            Controls.Find(TotalName, False)(0).Text = Convert.ToDouble(tbCellCount.Text) * Convert.ToDouble(TempSpin.Value)
+        ElseIf TempSpin.Name.EndsWith(PerCellSuffix) Then
+            Controls.Find(TotalName, False)(0).Text = 0
         End If
 
     End Sub

@@ -163,10 +163,10 @@ Public Class fmAlarmStatus
         ' Setting SelectedIndex and the text boxes below can raise this handler again; SpinLock
         ' stops the re-entry.
         If SpinLock Then Exit Sub
-        Dim s As String
-        Dim s1 As String
-        Dim s2 As String
-        s = "Percentage"
+        Dim Suffix As String
+        Dim ctlname1 As String
+        Dim ctlname2 As String
+        Suffix = "Percentage"
         SpinLock = True
 
         ' SpinLock is released even when a rating that is not a number makes the product throw.
@@ -176,16 +176,16 @@ Public Class fmAlarmStatus
                 ' The target box names are derived by replacing the "Percentage" suffix with 1 and 2,
                 ' giving LowCurrentAlarmSetpoint1 and 2. If either is renamed, Find returns an empty
                 ' array and indexing (0) throws.
-                s1 = .name.Substring(0, .name.Length - s.Length) & "1"
-                s2 = .name.Substring(0, .name.Length - s.Length) & "2"
+                ctlname1 = .name.Substring(0, .name.Length - Suffix.Length) & "1"
+                ctlname2 = .name.Substring(0, .name.Length - Suffix.Length) & "2"
                 ' Below index 49 the box shows amps = rating * percent / 100; a rating of 200 at "45"
                 ' shows 90. Otherwise it shows "Disabled".
                 If .selectedindex < 49 Then
-                    Me.GroupBox8.Controls.Find(s1, False)(0).Text = Me.CurRating1.Text * .selecteditem / 100
-                    Me.GroupBox8.Controls.Find(s2, False)(0).Text = Me.CurRating2.Text * .selecteditem / 100
+                    Me.GroupBox8.Controls.Find(ctlname1, False)(0).Text = Me.CurRating1.Text * .selecteditem / 100
+                    Me.GroupBox8.Controls.Find(ctlname2, False)(0).Text = Me.CurRating2.Text * .selecteditem / 100
                 Else
-                    Me.GroupBox8.Controls.Find(s1, False)(0).Text = "Disabled"
-                    Me.GroupBox8.Controls.Find(s2, False)(0).Text = "Disabled"
+                    Me.GroupBox8.Controls.Find(ctlname1, False)(0).Text = "Disabled"
+                    Me.GroupBox8.Controls.Find(ctlname2, False)(0).Text = "Disabled"
                 End If
             End With
         Finally
@@ -197,20 +197,20 @@ Public Class fmAlarmStatus
     End Sub
     Private Sub UpdateDualChargers()
         Dim I As Integer
-        Dim Chkd As Boolean
+        Dim isDual As Boolean
 
-        Chkd = Me.chkDualChargers.Checked
-        Me.Label3.Visible = Chkd
-        Me.Label29.Visible = Chkd
-        Me.LowCurrentAlarmSetpoint2.Visible = Chkd
+        isDual = Me.chkDualChargers.Checked
+        Me.Label3.Visible = isDual
+        Me.Label29.Visible = isDual
+        Me.LowCurrentAlarmSetpoint2.Visible = isDual
 
         ' Hides the second charger's status lights when only one charger is configured. The
         ' bindings stay in place.
         For I = 40 To 60
-            Me.GroupBox8.Controls("CheckBox" & CStr(I)).Visible = Chkd
+            Me.GroupBox8.Controls("CheckBox" & CStr(I)).Visible = isDual
         Next
 
-        Me.ckbCommFail2.Visible = Chkd
+        Me.ckbCommFail2.Visible = isDual
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

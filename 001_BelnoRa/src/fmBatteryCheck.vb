@@ -84,8 +84,8 @@ Public Class fmBatteryCheck
             SpinLock = True
             ' associated control for percentage
             Dim spin As NumericUpDown = sender
-            Dim pfx = "Percentage"
-            Dim ass As String
+            Dim Suffix = "Percentage"
+            Dim PartnerName As String
             If spin.Value <= spin.Maximum And spin.Value >= spin.Minimum Then
                 spin.ForeColor = Color.Green
             Else
@@ -95,8 +95,8 @@ Public Class fmBatteryCheck
             ' The partner control's name is the spin's name without the "Percentage" suffix. A
             ' control with that name must sit directly on the form, or indexing the empty Find
             ' result throws.
-            ass = spin.Name.Substring(0, spin.Name.Length - pfx.Length)
-            With Me.Controls.Find(ass, False)(0)
+            PartnerName = spin.Name.Substring(0, spin.Name.Length - Suffix.Length)
+            With Me.Controls.Find(PartnerName, False)(0)
                 ' The partner shows a share of charger 1's rated current. For example, a rating of
                 ' 40 at 25 percent gives 10.
                 .Text = CDbl(CurRating1.Text) * spin.Value / 100

@@ -22,7 +22,7 @@ Partial Class fmChargerConfiguration
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.ChargerCellChem = New BelnoRa.MyLIstBox()
+        Me.ChargerCellChem = New BelnoRa.MyListBox()
         Me.ChargerCellCount = New BelnoRa.MyTextBox()
         Me.Label80 = New System.Windows.Forms.Label()
         Me.Label86 = New System.Windows.Forms.Label()
@@ -250,7 +250,7 @@ Partial Class fmChargerConfiguration
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents ChargerCellChem As BelnoRa.MyLIstBox
+    Friend WithEvents ChargerCellChem As BelnoRa.MyListBox
     Friend WithEvents ChargerCellCount As BelnoRa.MyTextBox
     Friend WithEvents Label80 As System.Windows.Forms.Label
     Friend WithEvents Label86 As System.Windows.Forms.Label

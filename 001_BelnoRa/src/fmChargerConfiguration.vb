@@ -44,19 +44,19 @@ Public Class fmChargerConfiguration
         Call UpdateDualChargers()
     End Sub
     Private Sub UpdateDualChargers()
-        Dim Visible = Me.chkDualChargers.Checked
-        Me.Label3.Visible = Visible
-        Me.Label4.Visible = Visible
-        Me.ChargerModelNumber2.Visible = Visible
-        Me.ChargerSerialNumber2.Visible = Visible
-        Me.ChargerBuildDate2.Visible = Visible
+        Dim isDual = Me.chkDualChargers.Checked
+        Me.Label3.Visible = isDual
+        Me.Label4.Visible = isDual
+        Me.ChargerModelNumber2.Visible = isDual
+        Me.ChargerSerialNumber2.Visible = isDual
+        Me.ChargerBuildDate2.Visible = isDual
     End Sub
 
     Private Sub ChargerCellChem_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChargerCellChem.SelectedIndexChanged
 
     End Sub
 
-    Private Sub ListBox1_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles ChargerCellChem.DrawItem
+    Private Sub ChargerCellChem_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles ChargerCellChem.DrawItem
         ' The list is owner-drawn (DrawMode is OwnerDrawFixed), so its items appear only because
         ' this handler draws them, always in black.
         e.Graphics.DrawString(ChargerCellChem.Items(e.Index).ToString, e.Font, Brushes.Black, e.Bounds, StringFormat.GenericDefault)

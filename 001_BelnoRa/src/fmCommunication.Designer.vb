@@ -50,7 +50,7 @@ Partial Class fmCommunication
         Me.lblProtocolNA = New System.Windows.Forms.Label()
         Me.GroupBox5 = New System.Windows.Forms.GroupBox()
         Me.chkSaveReset = New System.Windows.Forms.CheckBox()
-        Me.Dnp3UnsoleicEn = New System.Windows.Forms.CheckBox()
+        Me.Dnp3UnsolicEn = New System.Windows.Forms.CheckBox()
         Me.Dnp3RetryCount = New System.Windows.Forms.TextBox()
         Me.Label57 = New System.Windows.Forms.Label()
         Me.Dnp3Timeout = New System.Windows.Forms.TextBox()
@@ -315,7 +315,7 @@ Partial Class fmCommunication
         'GroupBox5
         '
         Me.GroupBox5.Controls.Add(Me.chkSaveReset)
-        Me.GroupBox5.Controls.Add(Me.Dnp3UnsoleicEn)
+        Me.GroupBox5.Controls.Add(Me.Dnp3UnsolicEn)
         Me.GroupBox5.Controls.Add(Me.Dnp3RetryCount)
         Me.GroupBox5.Controls.Add(Me.Label57)
         Me.GroupBox5.Controls.Add(Me.Dnp3Timeout)
@@ -344,15 +344,15 @@ Partial Class fmCommunication
         Me.chkSaveReset.Text = "Save and Reset"
         Me.chkSaveReset.UseVisualStyleBackColor = True
         '
-        'Dnp3UnsoleicEn
+        'Dnp3UnsolicEn
         '
-        Me.Dnp3UnsoleicEn.AutoSize = True
-        Me.Dnp3UnsoleicEn.Location = New System.Drawing.Point(5, 144)
-        Me.Dnp3UnsoleicEn.Name = "Dnp3UnsoleicEn"
-        Me.Dnp3UnsoleicEn.Size = New System.Drawing.Size(109, 17)
-        Me.Dnp3UnsoleicEn.TabIndex = 46
-        Me.Dnp3UnsoleicEn.Text = "DNP3 Unsolic En"
-        Me.Dnp3UnsoleicEn.UseVisualStyleBackColor = True
+        Me.Dnp3UnsolicEn.AutoSize = True
+        Me.Dnp3UnsolicEn.Location = New System.Drawing.Point(5, 144)
+        Me.Dnp3UnsolicEn.Name = "Dnp3UnsolicEn"
+        Me.Dnp3UnsolicEn.Size = New System.Drawing.Size(109, 17)
+        Me.Dnp3UnsolicEn.TabIndex = 46
+        Me.Dnp3UnsolicEn.Text = "DNP3 Unsolic En"
+        Me.Dnp3UnsolicEn.UseVisualStyleBackColor = True
         '
         'Dnp3RetryCount
         '
@@ -510,7 +510,7 @@ Partial Class fmCommunication
     Friend WithEvents Label46 As System.Windows.Forms.Label
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
     Friend WithEvents chkSaveReset As System.Windows.Forms.CheckBox
-    Friend WithEvents Dnp3UnsoleicEn As System.Windows.Forms.CheckBox
+    Friend WithEvents Dnp3UnsolicEn As System.Windows.Forms.CheckBox
     Friend WithEvents Dnp3RetryCount As System.Windows.Forms.TextBox
     Friend WithEvents Label57 As System.Windows.Forms.Label
     Friend WithEvents Dnp3Timeout As System.Windows.Forms.TextBox

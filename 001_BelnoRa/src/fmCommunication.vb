@@ -8,14 +8,14 @@ Public Class fmCommunication : Inherits SettingsTemplate
     Private Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Location = My.Settings.fmCommunicationLocation
         Loading = False
-        EvaulateProtocol()
+        EvaluateProtocol()
     End Sub
 
     ' Bind controls to your desired controls from this form.
 
     Public Overrides Sub BindControls()
         ' The stored protocol value is the combo index, so the item order must stay USB, ASCII,
-        ' RTU, TCP/IP to match the cases in EvaulateProtocol.
+        ' RTU, TCP/IP to match the cases in EvaluateProtocol.
         Dim bind As New System.Windows.Forms.Binding("SelectedIndex", dvSystemData, "I101NetworkProtocol")
         AddHandler bind.Format, AddressOf FormatProtocol
         AddHandler bind.Parse, AddressOf ParseProtocol
@@ -42,7 +42,7 @@ Public Class fmCommunication : Inherits SettingsTemplate
         TcpIpPort.DataBindings.Add("Text", dvSystemData, "I302TcpIpPort")
         Dnp3Address.DataBindings.Add("Text", dvSystemData, "I401Dnp3Address")
         Dnp3Destination.DataBindings.Add("Text", dvSystemData, "I402Dnp3Destination")
-        Dnp3UnsoleicEn.DataBindings.Add("Checked", dvSystemData, "I403Dnp3DNP3UnsolicEn")
+        Dnp3UnsolicEn.DataBindings.Add("Checked", dvSystemData, "I403Dnp3DNP3UnsolicEn")
         Dnp3IndefiniteRetry.DataBindings.Add("Text", dvSystemData, "I404Dnp3IndenfinteRetry")
         Dnp3Timeout.DataBindings.Add("Text", dvSystemData, "I405Dnp3Timeout")
         Dnp3RetryCount.DataBindings.Add("Text", dvSystemData, "I406DnpRetryCount")
@@ -65,7 +65,7 @@ Public Class fmCommunication : Inherits SettingsTemplate
         CG.InternalSettings4(False)
         Loading = False
         ' Runs after the reads so the visible group follows the protocol index now in the data.
-        EvaulateProtocol()
+        EvaluateProtocol()
     End Sub
     Public Overrides Sub btnWrite_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         CG.InternalSettings1(True)
@@ -80,16 +80,16 @@ Public Class fmCommunication : Inherits SettingsTemplate
     ''' </summary>
     Dim Loading As Boolean = True
     Private Sub NetworkProtocol_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles NetworkProtocol.SelectedIndexChanged
-        EvaulateProtocol()
+        EvaluateProtocol()
     End Sub
     ''' <summary>
     ''' Shows only the group for the selected protocol. Both groups sit at the same spot, so all are
     ''' hidden first and the chosen one is brought to the front. USB shows nothing. An index of -1
     ''' or any index above 3 shows the not-implemented label.
     ''' </summary>
-    Private Sub EvaulateProtocol()
+    Private Sub EvaluateProtocol()
         If Not Loading Then
-            Dim NotImplimented As Boolean = False
+            Dim NotImplemented As Boolean = False
             gbSerial.Visible = False
             gbTCPIP.Visible = False
             lblProtocolNA.Visible = False
@@ -107,9 +107,9 @@ Public Class fmCommunication : Inherits SettingsTemplate
                     gbTCPIP.BringToFront()
 
                 Case Else  'Everything rest
-                    NotImplimented = True
+                    NotImplemented = True
             End Select
-            If NotImplimented Then
+            If NotImplemented Then
                 lblProtocolNA.Visible = True
                 lblProtocolNA.BringToFront()
             End If

@@ -26,7 +26,7 @@ Public Class fmOperatingMode
         'Enable Disbaled Buttons
         MAIN_FORM.FileToolStripMenuItem.Enabled = True
         MAIN_FORM.ClockToolStripMenuItem.Enabled = True
-        MAIN_FORM.ExternalStripMenuItem.Enabled = True
+        MAIN_FORM.ViewToolStripMenuItem.Enabled = True
 
         'Set Global Variable used to determine if form is open
         OperatingModeOpen = False
@@ -50,7 +50,7 @@ Public Class fmOperatingMode
         'Disable other Main Form Menu Items
         MAIN_FORM.FileToolStripMenuItem.Enabled = False
         MAIN_FORM.ClockToolStripMenuItem.Enabled = False
-        MAIN_FORM.ExternalStripMenuItem.Enabled = False
+        MAIN_FORM.ViewToolStripMenuItem.Enabled = False
 
         'Restore form location from global settings
         Me.Location = My.Settings.fmOperatingModeLocation

@@ -89,11 +89,11 @@ Public Class fmSystemEqualize
     Private Sub Percentage_ValueChanged(ByVal sender As Object, ByVal e As EventArgs)
         If SpinLock Then Exit Sub
         SpinLock = True
-        Dim SpinName As String
-        Dim strTextBox As String
+        Dim PartnerName As String
+        Dim Suffix As String
         Dim ctrlSpin As NumericUpDown
 
-        strTextBox = "Percentage"
+        Suffix = "Percentage"
         ctrlSpin = CType(sender, NumericUpDown)
 
         If ctrlSpin.Value <= ctrlSpin.Maximum And ctrlSpin.Value >= ctrlSpin.Minimum Then
@@ -103,8 +103,8 @@ Public Class fmSystemEqualize
             ctrlSpin.ForeColor = Color.Red
         End If
 
-        SpinName = ctrlSpin.Name.Substring(0, ctrlSpin.Name.Length - strTextBox.Length)
-        Me.Controls.Find(SpinName, False)(0).Text = CurRating1.Text * CDbl(ctrlSpin.Value) / 100
+        PartnerName = ctrlSpin.Name.Substring(0, ctrlSpin.Name.Length - Suffix.Length)
+        Me.Controls.Find(PartnerName, False)(0).Text = CurRating1.Text * CDbl(ctrlSpin.Value) / 100
         SpinLock = False
     End Sub
 

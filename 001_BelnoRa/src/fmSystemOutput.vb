@@ -106,7 +106,7 @@ Public Class fmSystemOutput
         If SpinLock Then Exit Sub
         SpinLock = True
         Dim ctlname1 As String, ctlname2 As String
-        Dim str As String = "Percentage"
+        Dim Suffix As String = "Percentage"
         Dim ctl As NumericUpDown = sender
         If ctl.Value <= ctl.Maximum And ctl.Value >= ctl.Minimum Then
         End If
@@ -114,8 +114,8 @@ Public Class fmSystemOutput
         ' "CurrentLimitSetpointPercentage" gives "CurrentLimitSetpoint1" and
         ' "CurrentLimitSetpoint2"; renaming either side makes Find return nothing and the (0)
         ' index throws.
-        ctlname1 = ctl.Name.Substring(0, ctl.Name.Length - str.Length) & "1"
-        ctlname2 = ctl.Name.Substring(0, ctl.Name.Length - str.Length) & "2"
+        ctlname1 = ctl.Name.Substring(0, ctl.Name.Length - Suffix.Length) & "1"
+        ctlname2 = ctl.Name.Substring(0, ctl.Name.Length - Suffix.Length) & "2"
         ' The rating text is converted to a number implicitly, so non-numeric text throws here,
         ' after which SpinLock is still released; a rating of 50 at 105% shows 52.5.
         Try

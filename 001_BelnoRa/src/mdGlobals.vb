@@ -179,7 +179,7 @@ Module mdGlobals
         End Sub
 
     End Class
-    Public Class MyLIstBox
+    Public Class MyListBox
         Inherits ListBox
 
         Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
