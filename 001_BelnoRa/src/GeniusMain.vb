@@ -31,12 +31,9 @@ Public Class GeniusMain
     Private Sub GeniusMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = ApplicationTitle
         SetForm = New fmSettings
-        Dim tDialogResult As DialogResult
         ' Only a Yes from the startup settings dialog continues. Any other result ends the program
         ' at once with End, so FormClosing does not run.
-        tDialogResult = SetForm.ShowDialog
-
-        If tDialogResult = Windows.Forms.DialogResult.Yes Then
+        If SetForm.ShowDialog = Windows.Forms.DialogResult.Yes Then
         Else
             End
         End If
@@ -258,8 +255,7 @@ Public Class GeniusMain
         For Each f In Me.MdiChildren
             ' Each MDI child's SystemData currency manager is refreshed so that bound controls
             ' redraw with the newly loaded data.
-            Dim MyCurrency As CurrencyManager = CType(f.BindingContext.Item(CG.GENIUS_DATA.SystemData), CurrencyManager)
-            MyCurrency.Refresh()
+            CType(f.BindingContext.Item(CG.GENIUS_DATA.SystemData), CurrencyManager).Refresh()
         Next
         BindingsStart()
         EnableChildForms()
@@ -509,8 +505,7 @@ Public Class GeniusMain
 
             If TypeOf ChildForm Is SettingsTemplate Then
                 SettingsForm = CType(ChildForm, SettingsTemplate)
-                Dim myCurrencyManager As CurrencyManager = CType(SettingsForm.BindingContext.Item(dvSystemData), CurrencyManager)
-                myCurrencyManager.SuspendBinding()
+                SettingsForm.BindingContext.Item(dvSystemData).SuspendBinding()
             End If
         Next
     End Sub

@@ -133,9 +133,9 @@ Public Class fmAlarmStatus
     End Sub
 
     Public Overrides Sub btnRead_Click(sender As Object, e As System.EventArgs)
-        CG.ReadChargerValues(1)
-        CG.ReadChargerStatus(1)
-        CG.ReadChargerStatus(2)
+        CG.ReadChargerValues(WelvoTix.CommsGenius.ChargerIDEnum.Charger1)
+        CG.ReadChargerStatus(WelvoTix.CommsGenius.ChargerIDEnum.Charger1)
+        CG.ReadChargerStatus(WelvoTix.CommsGenius.ChargerIDEnum.Charger2)
         CG.SystemSettings(False)
         ' Recompute the derived text boxes from the values just read.
         Call Me.RefreshSpins()

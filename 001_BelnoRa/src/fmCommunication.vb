@@ -95,14 +95,14 @@ Public Class fmCommunication : Inherits SettingsTemplate
             lblProtocolNA.Visible = False
 
             Select Case NetworkProtocol.SelectedIndex
-                Case 0     'USB
-                Case 1       'Serial ASCII
+                Case WelvoTix.CommsGenius.NetworkProtocolID.USB_Cable
+                Case WelvoTix.CommsGenius.NetworkProtocolID.Serial_MODbus_ASCII
                     gbSerial.Visible = True
                     gbSerial.BringToFront()
-                Case 2       'Serial RTU
+                Case WelvoTix.CommsGenius.NetworkProtocolID.Serial_MODbus_RTU
                     gbSerial.Visible = True
                     gbSerial.BringToFront()
-                Case 3       'Modbus TCP
+                Case WelvoTix.CommsGenius.NetworkProtocolID.MODbus_TCP_IP
                     gbTCPIP.Visible = True
                     gbTCPIP.BringToFront()
 

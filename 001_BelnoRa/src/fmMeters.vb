@@ -78,8 +78,8 @@ Public Class fmMeters
 
     Public Overrides Sub btnRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Both chargers are read whether or not the remote column is visible.
-        CG.ReadChargerValues(1)
-        CG.ReadChargerValues(2)
+        CG.ReadChargerValues(WelvoTix.CommsGenius.ChargerIDEnum.Charger1)
+        CG.ReadChargerValues(WelvoTix.CommsGenius.ChargerIDEnum.Charger2)
     End Sub
 
     Public Overrides Sub btnWrite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -133,7 +133,7 @@ Public Class fmOperatingMode
 
             CG.SystemControl(False)
             CG.SystemValue(False)
-            CG.ReadChargerStatus(1)
+            CG.ReadChargerStatus(WelvoTix.CommsGenius.ChargerIDEnum.Charger1)
 
             'Display if read is relevant
             If CG.SystemRecord.SC1PeriodicEqualize = True Or CG.SystemRecord.SC10EnableDemandAutoEqualize = True Then
@@ -220,8 +220,8 @@ Public Class fmOperatingMode
             ' shown as "5:45".
             Dim eqtime As Integer = CG.SystemRecord.ST04EqualizeTimeLimit * 60
             Dim elaptime As Integer = eqtime - EqTimeRemain
-            Dim elaphr As Integer = CInt((elaptime) \ 60)
-            Dim elapmin As Integer = CInt((elaptime Mod 60))
+            Dim elaphr As Integer = elaptime \ 60
+            Dim elapmin As Integer = elaptime Mod 60
             txtEqlTimeElapsed.Text = CStr(elaphr) & ":" & Format(elapmin, "00")
         End If
     End Sub

@@ -14,7 +14,6 @@ Public Class fmSettings
     
     Private Sub fmSettings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        CG = CG
         Me.Text = ApplicationTitle & " Getting Started"
 
         My.Settings.DefaultSaveFile = ""
@@ -38,7 +37,7 @@ Public Class fmSettings
         If Environment.GetCommandLineArgs.Length > 1 Then
             Dim s As String
 
-            s = Environment.GetCommandLineArgs(1).ToString
+            s = Environment.GetCommandLineArgs(1)
 
             ' The check ignores case and looks at the extension.
             If s.ToLower.EndsWith("." & CommsGeniusSetupFileExtension) Then

@@ -80,7 +80,7 @@ Public Class fmSystemOutput
 
     'when the read button is clicked, do the read then refresh the controls
     Public Overrides Sub btnRead_Click(sender As System.Object, e As System.EventArgs)
-        CG.ReadChargerValues(1)
+        CG.ReadChargerValues(WelvoTix.CommsGenius.ChargerIDEnum.Charger1)
         CG.SystemSettings(False)
         ' Refresh runs last so the readouts use the values just read.
         RefreshSpins()

@@ -183,8 +183,6 @@ Module mdGlobals
         Inherits ListBox
 
         Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
-            Dim b As New SolidBrush(Me.ForeColor)
-            b.Dispose()
         End Sub
 
         Public Sub New()
@@ -198,11 +196,9 @@ Module mdGlobals
         Inherits NumericUpDown
 
         Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
-            Dim b As New SolidBrush(Me.ForeColor)
             If Me.Value = 51 Then
                 Me.Text = "Disabled"
             End If
-            b.Dispose()
         End Sub
 
         ''' <summary>
@@ -494,7 +490,7 @@ Module mdGlobals
 
         ' The dataset must be wrapped before Load, because loading the document fills the dataset
         ' it is synchronized with.
-        SAVE_DATA_DOCUMENT = New System.Xml.XmlDataDocument(DirectCast(Data, DataSet))
+        SAVE_DATA_DOCUMENT = New System.Xml.XmlDataDocument(Data)
 
         SAVE_DATA_DOCUMENT.Load(Filename)
 
