@@ -14,6 +14,16 @@ Public Class SettingsTemplate
         ' This default back color restores fields after they were marked red.
         SystemColor = TempTb.BackColor
         ToolTip.AutoPopDelay = 10000
+        ' Keys reach SettingsTemplate_KeyDown before the control that has focus.
+        Me.KeyPreview = True
+    End Sub
+
+    Private Sub SettingsTemplate_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
+        ' Mono's NumericUpDown leaves ChangingText set when a committed value writes back the text
+        ' already shown, and then takes the next key typed into it for its own change, so that edit
+        ' never reaches the data. .NET clears the flag after every text update; so does this before
+        ' each key reaches a spin.
+        If TypeOf ActiveControl Is UpDownBase Then GetType(UpDownBase).GetProperty("ChangingText", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(ActiveControl, False)
     End Sub
 
 

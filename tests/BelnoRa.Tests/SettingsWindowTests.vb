@@ -5,6 +5,10 @@ Public Class SettingsWindowTests
     Implements IDisposable
 
     Private Equalize As fmSystemEqualize
+    Private Declare Function XOpenDisplay Lib "libX11.so.6" (ByVal Name As IntPtr) As IntPtr
+    Private Declare Function XSetInputFocus Lib "libX11.so.6" (ByVal Display As IntPtr, ByVal Window As IntPtr, ByVal RevertTo As Integer, ByVal Time As IntPtr) As Integer
+    Private Declare Function XSync Lib "libX11.so.6" (ByVal Display As IntPtr, ByVal Discard As Boolean) As Integer
+    Private Shared ReadOnly Display As IntPtr = XOpenDisplay(IntPtr.Zero)
 
     Public Sub New()
         CG = New CommsGenius()
@@ -31,6 +35,17 @@ Public Class SettingsWindowTests
         MAIN_FORM = Main
         Return Window
     End Function
+
+    ' Types into the spin by keys over its whole text, then tabs on, as a user does. The virtual
+    ' display has no window manager, so the window is given the input focus that SendKeys types into.
+    Private Sub TypeInto(ByVal Spin As NumericUpDown, ByVal Text As String)
+        XSetInputFocus(Display, Spin.FindForm.Handle, 1, IntPtr.Zero)
+        XSync(Display, False)
+        Spin.Focus()
+        Spin.Select(0, Spin.Text.Length)
+        SendKeys.SendWait(Text)
+        Spin.FindForm.SelectNextControl(Spin, True, True, True, True)
+    End Sub
 
     <Fact>
     Public Sub ViewWindow_ShowsTheRecordScaledAndWritesAChangeBack()
@@ -84,6 +99,26 @@ Public Class SettingsWindowTests
 
         Assert.Equal("SN2403-0158", Config.ChargerSerialNumber2.Text)
         Config.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ChargerSave_OfAValueTypedAfterASave_WritesThatValue()
+        CG = New CommsGenius(Environment.GetEnvironmentVariable("CHARGER_PORT"))
+        dvSystemData = CG.dvSystemData
+        dvCharger1 = CG.dvCharger1
+        dvCharger2 = CG.dvCharger2
+        Dim Window = Open(Of fmSystemEqualize)(FormEnum.fmSystemEqualize)
+        Global.BelnoRa.My.MySettings.Default.SkipSaveWarning = True
+        MAIN_FORM.LoadConfigurationSettingFromCommsGeniusToolStripMenuItem.PerformClick()
+        TypeInto(Window.EqualizeAcOnDelay, "7")
+        MAIN_FORM.SaveNonVolatileToolStripMenuItem.PerformClick()
+        TypeInto(Window.EqualizeAcOnDelay, "3")
+        MAIN_FORM.SaveNonVolatileToolStripMenuItem.PerformClick()
+
+        Assert.True(CG.SystemSettings())
+        CG.CloseConnectPort()
+        Assert.Equal(3, CInt(CG.SystemRecord.ST03EqualizeAcOnDelay))
+        Window.Dispose()
     End Sub
 
     <Fact>
