@@ -23,7 +23,10 @@ Public Class SettingsTemplate
         ' already shown, and then takes the next key typed into it for its own change, so that edit
         ' never reaches the data. .NET clears the flag after every text update; so does this before
         ' each key reaches a spin.
-        If TypeOf ActiveControl Is UpDownBase Then GetType(UpDownBase).GetProperty("ChangingText", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(ActiveControl, False)
+        If TypeOf ActiveControl Is UpDownBase Then
+            Dim ChangingText = GetType(UpDownBase).GetProperty("ChangingText", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            ChangingText.SetValue(ActiveControl, False)
+        End If
     End Sub
 
 

@@ -11,10 +11,7 @@ Public Class SettingsWindowTests
     Private Shared ReadOnly Display As IntPtr = XOpenDisplay(IntPtr.Zero)
 
     Public Sub New()
-        CG = New CommsGenius()
-        dvSystemData = CG.dvSystemData
-        dvCharger1 = CG.dvCharger1
-        dvCharger2 = CG.dvCharger2
+        Join(New CommsGenius())
         Equalize = Open(Of fmSystemEqualize)(FormEnum.fmSystemEqualize)
         MAIN_FORM = New GeniusMain
     End Sub
@@ -22,6 +19,14 @@ Public Class SettingsWindowTests
     Public Sub Dispose() Implements IDisposable.Dispose
         Equalize.Dispose()
         MAIN_FORM.Dispose()
+    End Sub
+
+    ' As GeniusMain's Load hooks the windows' data views up to CommsGenius.
+    Private Sub Join(ByVal Genius As CommsGenius)
+        CG = Genius
+        dvSystemData = CG.dvSystemData
+        dvCharger1 = CG.dvCharger1
+        dvCharger2 = CG.dvCharger2
     End Sub
 
     ' As GeniusMain.LoadFormMenuItem_Click opens a View window, but on its own: the main window is
@@ -87,10 +92,7 @@ Public Class SettingsWindowTests
 
     <Fact>
     Public Sub ChargerConfigurationRead_OfDualChargers_ShowsTheSecondCharger()
-        CG = New CommsGenius(Environment.GetEnvironmentVariable("CHARGER_PORT"))
-        dvSystemData = CG.dvSystemData
-        dvCharger1 = CG.dvCharger1
-        dvCharger2 = CG.dvCharger2
+        Join(New CommsGenius(Environment.GetEnvironmentVariable("CHARGER_PORT")))
         Dim Config = Open(Of fmChargerConfiguration)(FormEnum.fmChargerConfiguration)
         Config.chkDualChargers.Checked = True
         Config.ValidateChildren()
@@ -103,10 +105,7 @@ Public Class SettingsWindowTests
 
     <Fact>
     Public Sub ChargerSave_OfAValueTypedAfterASave_WritesThatValue()
-        CG = New CommsGenius(Environment.GetEnvironmentVariable("CHARGER_PORT"))
-        dvSystemData = CG.dvSystemData
-        dvCharger1 = CG.dvCharger1
-        dvCharger2 = CG.dvCharger2
+        Join(New CommsGenius(Environment.GetEnvironmentVariable("CHARGER_PORT")))
         Dim Window = Open(Of fmSystemEqualize)(FormEnum.fmSystemEqualize)
         Global.BelnoRa.My.MySettings.Default.SkipSaveWarning = True
         MAIN_FORM.LoadConfigurationSettingFromCommsGeniusToolStripMenuItem.PerformClick()
