@@ -18,6 +18,7 @@ Public Class SettingsWindowTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Equalize.Dispose()
+        If MAIN_FORM.Visible Then MAIN_FORM.Close()
         MAIN_FORM.Dispose()
     End Sub
 
@@ -41,15 +42,37 @@ Public Class SettingsWindowTests
         Return Window
     End Function
 
-    ' Types into the spin by keys over its whole text, then tabs on, as a user does. The virtual
-    ' display has no window manager, so the window is given the input focus that SendKeys types into.
-    Private Sub TypeInto(ByVal Spin As NumericUpDown, ByVal Text As String)
-        XSetInputFocus(Display, Spin.FindForm.Handle, 1, IntPtr.Zero)
+    ' Types into the spin by keys over its whole text, then tabs on unless told to stay, as a user
+    ' does. The virtual display has no window manager, so the main window is given the input focus
+    ' that SendKeys types into.
+    Private Sub TypeInto(ByVal Spin As NumericUpDown, ByVal Text As String, Optional ByVal TabOn As Boolean = True)
+        XSetInputFocus(Display, Spin.TopLevelControl.Handle, 1, IntPtr.Zero)
         XSync(Display, False)
         Spin.Focus()
         Spin.Select(0, Spin.Text.Length)
         SendKeys.SendWait(Text)
-        Spin.FindForm.SelectNextControl(Spin, True, True, True, True)
+        If TabOn Then Spin.FindForm.SelectNextControl(Spin, True, True, True, True)
+    End Sub
+
+    ' Shows the main window as the program starts it. Its dialogs are answered as a user does: the
+    ' Getting Started window by the stand-in's port and Connect, the save warning by OK. The
+    ' message that the test runner's command line is no settings file is closed.
+    Private Sub StartMainWindow()
+        Dim Answer As New Timer With {.Interval = 300, .Enabled = True}
+        AddHandler Answer.Tick, Sub()
+                                    Dim Forms = Application.OpenForms.Cast(Of Form).ToArray
+                                    Dim Message = Forms.FirstOrDefault(Function(F) F.GetType.Name = "MessageBoxForm")
+                                    If Message IsNot Nothing Then
+                                        Message.Close()
+                                    ElseIf Forms.OfType(Of fmSettings).Any Then
+                                        Global.BelnoRa.My.MySettings.Default.ComPortName = Environment.GetEnvironmentVariable("CHARGER_PORT")
+                                        Forms.OfType(Of fmSettings).Single.Button2.PerformClick()
+                                    ElseIf Forms.OfType(Of fmSaveWarning).Any Then
+                                        Forms.OfType(Of fmSaveWarning).Single.OK_Button.PerformClick()
+                                    End If
+                                End Sub
+        AddHandler MAIN_FORM.Disposed, Sub() Answer.Dispose()
+        MAIN_FORM.Show()
     End Sub
 
     <Fact>
@@ -104,20 +127,28 @@ Public Class SettingsWindowTests
     End Sub
 
     <Fact>
-    Public Sub ChargerSave_OfAValueTypedAfterASave_WritesThatValue()
-        Join(New CommsGenius(Environment.GetEnvironmentVariable("CHARGER_PORT")))
-        Dim Window = Open(Of fmSystemEqualize)(FormEnum.fmSystemEqualize)
+    Public Sub ChargerSave_OfAValueTyped_WritesThatValue()
+        StartMainWindow()
+        MAIN_FORM.SystemEqualizeToolStripMenuItem.PerformClick()
+        Dim Window = MAIN_FORM.MdiChildren.OfType(Of fmSystemEqualize).Single
         Global.BelnoRa.My.MySettings.Default.SkipSaveWarning = True
         MAIN_FORM.LoadConfigurationSettingFromCommsGeniusToolStripMenuItem.PerformClick()
         TypeInto(Window.EqualizeAcOnDelay, "7")
         MAIN_FORM.SaveNonVolatileToolStripMenuItem.PerformClick()
+        ' A value typed after a save.
         TypeInto(Window.EqualizeAcOnDelay, "3")
         MAIN_FORM.SaveNonVolatileToolStripMenuItem.PerformClick()
+        Assert.True(CG.SystemSettings())
+        Assert.Equal(3, CInt(CG.SystemRecord.ST03EqualizeAcOnDelay))
 
+        ' With the warning shown, a value typed into a box that is not the window's first and
+        ' still has the focus.
+        Global.BelnoRa.My.MySettings.Default.SkipSaveWarning = False
+        TypeInto(Window.EqualizeAcOnDelay, "9", False)
+        MAIN_FORM.SaveNonVolatileToolStripMenuItem.PerformClick()
         Assert.True(CG.SystemSettings())
         CG.CloseConnectPort()
-        Assert.Equal(3, CInt(CG.SystemRecord.ST03EqualizeAcOnDelay))
-        Window.Dispose()
+        Assert.Equal(9, CInt(CG.SystemRecord.ST03EqualizeAcOnDelay))
     End Sub
 
     <Fact>
