@@ -433,14 +433,6 @@ Public Class GeniusMain
         For Each ChildForm In Me.MdiChildren
             ' A value typed into a control that still has focus has not been validated yet.
             ' ValidateChildren forces that, so the edit is included before a save or write.
-            ' Under Mono each control it validates writes its value and puts the whole record back
-            ' into every bound control, so the focused control is written first: a value it has
-            ' already committed (as when a dialog takes the focus) would be overwritten otherwise.
-            If ChildForm.ActiveControl IsNot Nothing Then
-                For Each FocusBinding As Binding In ChildForm.ActiveControl.DataBindings
-                    FocusBinding.WriteValue()
-                Next
-            End If
             ChildForm.ValidateChildren()
         Next
     End Sub

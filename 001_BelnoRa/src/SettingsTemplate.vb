@@ -126,6 +126,18 @@ Public Class SettingsTemplate
         If Not CG Is Nothing Then CG.GENIUS_DATA.AcceptChanges()
     End Sub
 
+    ' Under Mono each control that ValidateChildren validates writes its value and puts the whole
+    ' record back into every bound control, so the focused control is written first: a value it
+    ' has already committed (as when a dialog takes the focus) would be overwritten otherwise.
+    Public Overrides Function ValidateChildren() As Boolean
+        If ActiveControl IsNot Nothing Then
+            For Each FocusBinding As Binding In ActiveControl.DataBindings
+                FocusBinding.WriteValue()
+            Next
+        End If
+        Return MyBase.ValidateChildren()
+    End Function
+
     Private Sub SettingsTemplate_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         Me.ValidateChildren()
     End Sub
